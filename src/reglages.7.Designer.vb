@@ -1,0 +1,4 @@
+Partial Class reglages
+    Inherits System.Windows.Forms.Form
+
+End Class
