@@ -4,7 +4,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     'On utilise le GDI32 de windows, fonction GetDeviceCaps
-    Private Declare Function GetDeviceCaps Lib "gdi32.dll" (ByVal hdc As IntPtr, ByVal capIndex As Integer) As Integer
 
 
     Private Sub PrintEnveloppePortrait_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintEnveloppePortrait.PrintPage

@@ -5,7 +5,6 @@ Imports excel = Microsoft.Office.Interop.Excel
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetDeviceCaps Lib "gdi32.dll" (ByVal hdc As IntPtr, ByVal capIndex As Integer) As Integer
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
 

@@ -188,6 +188,7 @@ Partial Public Class Form1
     ''' failure.
     ''' </summary>
     Private Declare Function GetWindowsDirectory Lib "kernel32" Alias "GetWindowsDirectoryA" (ByVal lpBuffer As String, ByVal nSize As Integer) As Integer
+    Private Const SW_SHOWNORMAL As Integer = 1
 
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
