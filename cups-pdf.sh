@@ -1,0 +1,7 @@
+#!/bin/sh
+# The printer here is CUPS with a PDF printer (printer-driver-cups-pdf): starts cupsd when it is
+# not running and makes "PDF" the default printer. Printed pages land in ~/PDF of the printing user.
+pgrep -x cupsd >/dev/null || cupsd
+for i in 1 2 3 4 5 6 7 8 9 10; do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_noopt.ppd
+lpadmin -d PDF

@@ -1,0 +1,64 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Threading
+
+' What the tests share: the program's own forms, modal dialogs answered as a user would, the pages
+' the PDF printer writes.
+Public Module Ui
+
+    ''' <summary>Answers given, in turn, to the modal dialogs that open; once empty, OK.</summary>
+    Public Answers As New Queue(Of DialogResult)
+    ''' <summary>Caption and text of each dialog answered, in order.</summary>
+    Public Dialogs As New List(Of String)
+    Private WithEvents Watch As Windows.Forms.Timer
+
+    Public Function Main() As Form1
+        If Watch Is Nothing Then
+            Watch = New Windows.Forms.Timer With {.Interval = 150, .Enabled = True}
+        End If
+        Dim f = CHEQUE_EXPRESS.My.MyProject.Forms.Form1
+        If Not f.Visible Then f.Show()
+        Pump(300)
+        Return f
+    End Function
+
+    Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible Then
+                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dialogs.Add(f.Text & ": " & If(field Is Nothing, "", CStr(field.GetValue(f))))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the program run its events for ms milliseconds.</summary>
+    Public Sub Pump(ms As Integer)
+        Dim sw = Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop While sw.ElapsedMilliseconds < ms
+    End Sub
+
+    ''' <summary>Runs act, then waits for the PDF printer's next page and returns its text.</summary>
+    Public Function Printed(act As Action) As String
+        Dim dir = Path.Combine(New Mono.Unix.UnixUserInfo(Mono.Unix.Native.Syscall.getuid()).HomeDirectory, "PDF")
+        Dim before = If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
+        act()
+        For i = 1 To 300
+            Pump(100)
+            If Directory.Exists(dir) AndAlso Directory.GetFiles(dir, "*.pdf").Length > before Then
+                Dim pdf = New DirectoryInfo(dir).GetFiles("*.pdf").OrderByDescending(Function(x) x.LastWriteTime).First()
+                Pump(1500)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim text = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+                Return text
+            End If
+        Next
+        Throw New TimeoutException("nothing printed")
+    End Function
+
+End Module
