@@ -44,6 +44,21 @@ Public Module Ui
 
     ''' <summary>Runs act, then waits for the PDF printer's next page and returns its text.</summary>
     Public Function Printed(act As Action) As String
+        ' One printing test at a time on this machine, so that the next new PDF is this one's.
+        Dim gate As IO.FileStream = Nothing
+        Do While gate Is Nothing
+            Try
+                gate = New FileStream("/tmp/cheque-tests-print.lock", FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
+            Catch ex As IOException
+                Thread.Sleep(200)
+            End Try
+        Loop
+        Using gate
+            Return PrintedAlone(act)
+        End Using
+    End Function
+
+    Private Function PrintedAlone(act As Action) As String
         Dim dir = Path.Combine(New Mono.Unix.UnixUserInfo(Mono.Unix.Native.Syscall.getuid()).HomeDirectory, "PDF")
         Dim before = If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
         act()
