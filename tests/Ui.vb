@@ -45,17 +45,14 @@ Public Module Ui
     ''' <summary>Runs act, then waits for the PDF printer's next page and returns its text.</summary>
     Public Function Printed(act As Action) As String
         ' One printing test at a time on this machine, so that the next new PDF is this one's.
-        Dim gate As IO.FileStream = Nothing
-        Do While gate Is Nothing
-            Try
-                gate = New FileStream("/tmp/cheque-tests-print.lock", FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
-            Catch ex As IOException
-                Thread.Sleep(200)
-            End Try
-        Loop
-        Using gate
+        Dim fd = Mono.Unix.Native.Syscall.open("/tmp/cheque-tests-print.lock", Mono.Unix.Native.OpenFlags.O_CREAT Or Mono.Unix.Native.OpenFlags.O_RDWR, Mono.Unix.Native.FilePermissions.DEFFILEMODE)
+        Dim lk As New Mono.Unix.Native.Flock With {.l_type = Mono.Unix.Native.LockType.F_WRLCK}
+        Mono.Unix.Native.Syscall.fcntl(fd, Mono.Unix.Native.FcntlCommand.F_SETLKW, lk)
+        Try
             Return PrintedAlone(act)
-        End Using
+        Finally
+            Mono.Unix.Native.Syscall.close(fd)
+        End Try
     End Function
 
     Private Function PrintedAlone(act As Action) As String
