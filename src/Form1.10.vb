@@ -532,7 +532,7 @@ Partial Public Class Form1
         Dim f As Short
         Dim vfile, vpath As String
         f = FreeFile()
-        vpath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\system"
+        vpath = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\System"
         vfile = vpath & "\dlfont.fft"
         Dim dat As String = ""
         ' The file is opened in random mode with 50-byte records. If it is empty, dat stays "" and

@@ -408,7 +408,7 @@ Partial Public Class Form1
             Dim ns1fft As String
             ' The system folder under ApplicationData must exist, because FileOpen creates the
             ' file but not the folder.
-            repseaup = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\system"
+            repseaup = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\System"
             ns1fft = repseaup & "\dlfont.fft"
 
             ns1 = FreeFile()
