@@ -1,9 +1,37 @@
 Public Class ChequeTests
 
+    <Test> Public Sub StartsInItsTrial()
+        Dim f = Ui.Main()
+        StringAssert.EndsWith("Version d'évaluation - 10 essais restants", f.Text)
+        Assert.AreEqual(1, f.STATUTLICENCE)
+    End Sub
+
     <Test> Public Sub AmountsInWords()
-        Dim f As New Form1
-        Assert.AreEqual("Zéro", f.NBLT(0))
-        Assert.AreEqual("vingt et un", f.NBLT(21))
+        Dim f = Ui.Main()
+        For Each c In {"0|Zéro dollar-", "21|Vingt et un dollars-", "80|Quatre-vingts dollars-", "71|Soixante et onze dollars-", "1234,07|Mille deux cent trente quatre dollars-"}
+            f.TextChiffre.Text = c.Split("|"c)(0)
+            StringAssert.StartsWith(c.Split("|"c)(1), f.TextBoxSommeChiffre.Text)
+        Next
+        StringAssert.EndsWith("-07", f.TextBoxSommeChiffre.Text)
+    End Sub
+
+    <Test> Public Sub PrintsACheque()
+        Dim f = Ui.Main()
+        f.TextChiffre.Text = "125,50"
+        f.ComboOrdre.Text = "Jean Tremblay"
+        f.ComboMemo.Text = "Loyer janvier"
+        For Each radio In {f.RadioButtonHoriz, f.RadioButtonVert}
+            radio.Checked = True
+            Dim pages = 0
+            AddHandler f.PrintDocumentPaysage.PrintPage, Sub() pages += 1
+            AddHandler f.PrintDocumentPortrait.PrintPage, Sub() pages += 1
+            f.Button1.PerformClick()
+            Assert.Greater(pages, 0, "aperçu")
+            Dim text = Ui.Printed(Sub() f.Button4.PerformClick())
+            For Each s In {"Cent vingt cinq dollars", "50", "Jean Tremblay", f.TextDate.Text, "Loyer janvier"}
+                StringAssert.Contains(s, text.Replace(vbLf, " "))
+            Next
+        Next
     End Sub
 
 End Class

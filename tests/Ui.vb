@@ -22,9 +22,15 @@ Public Module Ui
         Return f
     End Function
 
+    Private Seen As Form, Ticks As Integer
+
     Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible Then
+                ' Left open a moment, as a user would, so that it draws (a preview renders its pages).
+                If f IsNot Seen Then Seen = f : Ticks = 0
+                Ticks += 1
+                If Ticks < 5 Then Exit For
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Dialogs.Add(f.Text & ": " & If(field Is Nothing, "", CStr(field.GetValue(f))))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
@@ -57,12 +63,12 @@ Public Module Ui
 
     Private Function PrintedAlone(act As Action) As String
         Dim dir = Path.Combine(New Mono.Unix.UnixUserInfo(Mono.Unix.Native.Syscall.getuid()).HomeDirectory, "PDF")
-        Dim before = If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
+        Dim before = If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {})
         act()
         For i = 1 To 300
             Pump(100)
-            If Directory.Exists(dir) AndAlso Directory.GetFiles(dir, "*.pdf").Length > before Then
-                Dim pdf = New DirectoryInfo(dir).GetFiles("*.pdf").OrderByDescending(Function(x) x.LastWriteTime).First()
+            Dim pdf = If(Directory.Exists(dir), New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) Not before.Contains(x.FullName)).FirstOrDefault(), Nothing)
+            If pdf IsNot Nothing Then
                 Pump(1500)
                 Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim text = p.StandardOutput.ReadToEnd()
