@@ -81,6 +81,8 @@ Partial Public Class Form1
                 ' totalling 5 gives 85 * 3.98 = 338.3, stored as 338.
                 Me.PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = max(trueHCH, trueHCH + (DECY + DECY_Laser + DECY_LETTRE_CHEQUE)) * 3.98
                 Me.PrintDocumentPaysage.DefaultPageSettings.PaperSize.Width = max(trueLCH, trueLCH + (DECX + DECX_LETTRE_CHEQUE)) * 3.98
+                ' A preview leaves its own controller on the document (Mono): print to the printer.
+                Me.PrintDocumentPaysage.PrintController = New StandardPrintController
                 Me.PrintDocumentPaysage.Print()
             Else
                 Me.PrintDocumentPortrait.PrinterSettings.PrinterName = IMPRIMANTE
@@ -90,6 +92,8 @@ Partial Public Class Form1
                 ' Portrait paper always uses this fixed size, whatever the bank's HCH and LCH.
                 Me.PrintDocumentPortrait.DefaultPageSettings.PaperSize.Height = 689
                 Me.PrintDocumentPortrait.DefaultPageSettings.PaperSize.Width = 314
+                ' A preview leaves its own controller on the document (Mono): print to the printer.
+                Me.PrintDocumentPortrait.PrintController = New StandardPrintController
                 Me.PrintDocumentPortrait.Print()
             End If
 

@@ -27,3 +27,43 @@ int GetDeviceCaps(void *hdc, int index)
     GdipGetDC(hdc, &again);
     return (int)(dpi + 0.5f);
 }
+
+/* Mono's System.Drawing makes a printer page's graphics at the resolution that the page settings
+ * hold. The program asks for a quality (PrinterResolution.Kind High, Medium, Low) that Windows's
+ * driver turns into its own resolution, leaving X and Y at 0, and a page at 0 dpi prints blank.
+ * System.Drawing's call is mapped here (see printer.sh), and a resolution of 0 becomes the PDF
+ * printer's own, 300 dpi. */
+#include <dlfcn.h>
+
+static void *printer_context;
+
+int GdipGetPostScriptGraphicsContext(char *file, int width, int height, double dpix, double dpiy, void **graphics)
+{
+    static int (*real)(char *, int, int, double, double, void **);
+    int status;
+
+    if (!real)
+        real = dlsym(dlopen("libgdiplus.so.0", RTLD_NOW), "GdipGetPostScriptGraphicsContext");
+    status = real(file, width, height, dpix > 0 ? dpix : 300, dpiy > 0 ? dpiy : 300, graphics);
+    printer_context = *graphics;
+    return status;
+}
+
+/* The page graphics that Mono builds on that context takes the program's units (1/100 inch) as
+ * points (1/72 inch), so every position came out 100/72 too far: scaled by 0.72, positions and
+ * sizes land where Windows puts them (text, which Mono already sizes in points, comes out at 72 %). */
+extern int GdipScaleWorldTransform(void *graphics, float sx, float sy, int order);
+
+int GdipCreateFromHDC(void *hdc, void **graphics)
+{
+    static int (*real)(void *, void **);
+    int status;
+
+    if (!real)
+        real = dlsym(dlopen("libgdiplus.so.0", RTLD_NOW), "GdipCreateFromHDC");
+    status = real(hdc, graphics);
+    if (status == 0 && hdc == printer_context) {
+        GdipScaleWorldTransform(*graphics, 0.72f, 0.72f, 0);
+    }
+    return status;
+}

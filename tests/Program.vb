@@ -29,7 +29,7 @@ Public Module Program
 
     Private Sub Report(r As ITestResult)
         If Not r.Test.IsSuite AndAlso r.ResultState.Status <> TestStatus.Passed Then
-            Console.WriteLine(r.Test.FullName & ": " & r.ResultState.ToString() & vbLf & r.Message & vbLf & r.StackTrace)
+            Console.WriteLine(r.Test.FullName & ": " & r.ResultState.ToString() & vbLf & r.Output & r.Message & vbLf & r.StackTrace)
         End If
         For Each c In r.Children
             Report(c)

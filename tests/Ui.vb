@@ -48,7 +48,7 @@ Public Module Ui
         Loop While sw.ElapsedMilliseconds < ms
     End Sub
 
-    ''' <summary>Runs act, then waits for the PDF printer's next page and returns its text.</summary>
+    ''' <summary>Runs act, then waits for the PDF printer's next pages and returns their text.</summary>
     Public Function Printed(act As Action) As String
         ' One printing test at a time on this machine, so that the next new PDF is this one's.
         Dim fd = Mono.Unix.Native.Syscall.open("/tmp/cheque-tests-print.lock", Mono.Unix.Native.OpenFlags.O_CREAT Or Mono.Unix.Native.OpenFlags.O_RDWR, Mono.Unix.Native.FilePermissions.DEFFILEMODE)
@@ -67,16 +67,19 @@ Public Module Ui
         act()
         For i = 1 To 300
             Pump(100)
-            Dim pdf = If(Directory.Exists(dir), New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) Not before.Contains(x.FullName)).FirstOrDefault(), Nothing)
-            If pdf IsNot Nothing Then
+            If Directory.Exists(dir) AndAlso Directory.GetFiles(dir, "*.pdf").Except(before).Any() Then
                 Pump(1500)
-                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Dim text = p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
-                Return text
+                Return String.Join(vbFormFeed, Directory.GetFiles(dir, "*.pdf").Except(before).Select(Function(pdf) PdfText(pdf)))
             End If
         Next
         Throw New TimeoutException("nothing printed")
+    End Function
+
+    Private Function PdfText(pdf As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return text
     End Function
 
 End Module

@@ -2,7 +2,7 @@
 # Builds the program and the tests, then runs each test in its own process with a fresh HOME,
 # under Xvfb, with the PDF printer up. Prints "N passed, N failed" last.
 cd "$(dirname "$0")/.." || exit 2
-./cups-pdf.sh >/dev/null 2>&1
+./printer.sh >/dev/null 2>&1
 dotnet build tests/Tests.vbproj -nologo -v q > /tmp/build.log 2>&1 || { grep -E "error" /tmp/build.log | sort -u; exit 2; }
 bin=tests/bin/Debug/net48
 if [ -z "$DISPLAY" ]; then
