@@ -28,6 +28,8 @@ Public Class historique
 
     Private Sub NouvelEnregistrement()
         Me.HistoriqueBindingSource.AddNew()
+        ' Mono's AddNew stays on the current row: go to the new one, as .NET does.
+        Me.HistoriqueBindingSource.MoveLast()
 
     End Sub
 
@@ -68,6 +70,8 @@ Public Class historique
         ' mis 2 fois ici pour avoir la 2eme fois les ID automatique de la base (il y a des times qui changent par rapport Ã  la grille, je sais pas pourquoi 
         Try
             ' Enregistrement de la dataset dans la database
+            ' Mono's Validate does nothing: the cell being edited is committed here.
+            Me.DataGridView1.EndEdit()
             Me.Validate()
             Me.HistoriqueBindingSource.EndEdit()
             Me.HistoriqueTableAdapter.Update(Me.HistoriqueDataSet.Historique)
@@ -408,6 +412,8 @@ Public Class historique
         MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1
         MyPrintPreviewDialog.ShowIcon = False
         MyPrintPreviewDialog.ShowDialog()
+        ' Mono leaves the preview's controller on the document: print to the printer again.
+        MyPrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
     End Sub
     Private Sub ToolStripButton2_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.ButtonClick
 
