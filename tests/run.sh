@@ -6,8 +6,9 @@ cd "$(dirname "$0")/.." || exit 2
 dotnet build tests/Tests.vbproj -nologo -v q > /tmp/build.log 2>&1 || { grep -E "error" /tmp/build.log | sort -u; exit 2; }
 bin=tests/bin/Debug/net48
 if [ -z "$DISPLAY" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 & xvfb=$!
-  export DISPLAY=:97; sleep 1
+  n=97; while [ -e /tmp/.X$n-lock ]; do n=$((n+1)); done
+  Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 & xvfb=$!
+  export DISPLAY=:$n; sleep 1
 fi
 export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 pass=0; fail=0
