@@ -67,3 +67,45 @@ int GdipCreateFromHDC(void *hdc, void **graphics)
     }
     return status;
 }
+
+/* libgdiplus draws nothing for StringFormatFlagsDirectionVertical, which the portrait pages use:
+ * such a string is drawn turned a quarter turn clockwise, as Windows lays out a vertical line. */
+typedef struct { float X, Y, Width, Height; } RectF;
+extern int GdipGetStringFormatFlags(void *format, int *flags);
+extern int GdipCloneStringFormat(void *format, void **clone);
+extern int GdipSetStringFormatFlags(void *format, int flags);
+extern int GdipDeleteStringFormat(void *format);
+extern int GdipSaveGraphics(void *graphics, unsigned int *state);
+extern int GdipRestoreGraphics(void *graphics, unsigned int state);
+extern int GdipTranslateWorldTransform(void *graphics, float dx, float dy, int order);
+extern int GdipRotateWorldTransform(void *graphics, float angle, int order);
+
+#define DIRECTION_VERTICAL 2
+
+int GdipDrawString(void *graphics, const unsigned short *text, int length, void *font, const RectF *rect, void *format, void *brush)
+{
+    static int (*real)(void *, const unsigned short *, int, void *, const RectF *, void *, void *);
+    int flags = 0, status;
+    unsigned int state;
+    void *horizontal;
+    RectF turned;
+
+    if (!real)
+        real = dlsym(dlopen("libgdiplus.so.0", RTLD_NOW), "GdipDrawString");
+    if (!format || GdipGetStringFormatFlags(format, &flags) != 0 || !(flags & DIRECTION_VERTICAL))
+        return real(graphics, text, length, font, rect, format, brush);
+    /* The line's column runs from the layout's left edge over its width. */
+    turned.X = 0;
+    turned.Y = 0;
+    turned.Width = rect->Height;
+    turned.Height = rect->Width;
+    GdipCloneStringFormat(format, &horizontal);
+    GdipSetStringFormatFlags(horizontal, flags & ~DIRECTION_VERTICAL);
+    GdipSaveGraphics(graphics, &state);
+    GdipTranslateWorldTransform(graphics, rect->X, rect->Y, 0);
+    GdipRotateWorldTransform(graphics, 90, 0);
+    status = real(graphics, text, length, font, &turned, horizontal, brush);
+    GdipRestoreGraphics(graphics, state);
+    GdipDeleteStringFormat(horizontal);
+    return status;
+}
