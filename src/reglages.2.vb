@@ -240,7 +240,7 @@ Partial Public Class reglages
     ''' Restores the defaults of the bank currently selected in ComboBanque, plus the signature
     ''' scale and the letter-cheque options.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Test si l'utilisateur veut vraiment revenir aux réglages par défaut
         Dim reponse As DialogResult
         reponse = MessageBox.Show("Voulez-vous rétablir les valeurs par défaut ?", Form1.NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
@@ -304,7 +304,7 @@ Partial Public Class reglages
         NumericUpDecalH.Value = "35"
     End Sub
 
-    Private Sub ComboBanque_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBanque_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBanque.SelectedIndexChanged
         ' SelectedIndex is -1 when nothing is selected, and that value is then passed to
         ' LireReglageBanque.
         Dim nsect As Short = ComboBanque.SelectedIndex
@@ -411,7 +411,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
     End Sub
 
@@ -419,7 +419,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.Close()
     End Sub
 
@@ -431,5 +431,123 @@ Partial Public Class reglages
 
     End Sub
 
+    ''' <summary>
+    ''' Saves what the five tabs show, each under the key reglages_Load reads it from, and hands
+    ''' the new values to the running Form1, which otherwise reads them only at its own load.
+    ''' </summary>
+    Private Sub reglages_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Dim nsect As String = "nsect" & ComboBanque.SelectedIndex.ToString
+        SaveSetting("AppCan", nsect, "SL1G", SommeLet1Gauche.Value.ToString)
+        SaveSetting("AppCan", nsect, "SL1H", SommeLet1Haut.Value.ToString)
+        SaveSetting("AppCan", nsect, "SL1L", SommeLet1Longueur.Value.ToString)
+        SaveSetting("AppCan", nsect, "LCH", LongueurCheque.Value.ToString)
+        SaveSetting("AppCan", nsect, "HCH", HauteurCheque.Value.ToString)
+        SaveSetting("AppCan", nsect, "SCG", SommeChiffresGauche.Value.ToString)
+        SaveSetting("AppCan", nsect, "SCH", SommeChiffresHaut.Value.ToString)
+        SaveSetting("AppCan", nsect, "DG", DestinataireGauche.Value.ToString)
+        SaveSetting("AppCan", nsect, "DH", DestinataireHaut.Value.ToString)
+        SaveSetting("AppCan", nsect, "LG", LieuGauche.Value.ToString)
+        SaveSetting("AppCan", nsect, "LH", LieuHaut.Value.ToString)
+        SaveSetting("AppCan", nsect, "DAG", DateGauche.Value.ToString)
+        SaveSetting("AppCan", nsect, "DAH", DateHaut.Value.ToString)
+        SaveSetting("AppCan", nsect, "SG", SignatureGauche.Value.ToString)
+        SaveSetting("AppCan", nsect, "SH", SignatureHaut.Value.ToString)
+        SaveSetting("AppCan", "gen", "siech", SignatureEch.Value.ToString)
+        SaveSetting("AppCan", "gen", "LetCheq", IIf(CheckBoxImpressionLettreCheque.Checked, "1", "0"))
+        SaveSetting("AppCan", "gen", "LetCheq-V", NumericUpDecalV.Value.ToString)
+        SaveSetting("AppCan", "gen", "LetCheq-H", NumericUpDecalH.Value.ToString)
+
+        SaveSetting("AppCan", "gen", "cl", TextcarLim.Text)
+        SaveSetting("AppCan", "gen", "sm", TextSymboleMonaie.Text)
+        SaveSetting("AppCan", "gen", "mos", TextMonnaieSing.Text)
+        SaveSetting("AppCan", "gen", "mop", TextMonnaiePluriel.Text)
+        SaveSetting("AppCan", "nsect", "QI", (ComboPrintResolution.SelectedIndex - 4).ToString)
+        SaveSetting("AppCan", "gen", "decx", NumericUpDown27.Value.ToString)
+        SaveSetting("AppCan", "gen", "decy", NumericUpDown28.Value.ToString)
+        SaveSetting("AppCan", "gen", "formatDate", ComboFormatDate.Text)
+        SaveSetting("AppCan", "gen", "nbespDate", NumericUpDownEspacements.Value.ToString)
+
+        SaveSetting("AppCan", "ReglDos", "ncg", NumeroCompteGauche.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "nch", NumeroCompteHaut.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "tg", TitulaireGauche.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "th", TitulaireHaut.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "dag", DateDosGauche.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "dah", DateDosHaut.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "c1g", Comment1Gauche.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "c1h", Comment1Haut.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "c2g", Comment2Gauche.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "c2h", Comment2Haut.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "sig", SignatureDosGauche.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "sih", SignatureDosHaut.Value.ToString)
+        SaveSetting("AppCan", "ReglDos", "impVERT", IIf(RadioButton2.Checked, "1", "0"))
+
+        SaveSetting("AppCan", "genenv", "eg1", Exp1g.Value.ToString)
+        SaveSetting("AppCan", "genenv", "eh1", Exp1h.Value.ToString)
+        SaveSetting("AppCan", "genenv", "eesp", ExpEsp.Value.ToString)
+        SaveSetting("AppCan", "genenv", "dg1", Dest1g.Value.ToString)
+        SaveSetting("AppCan", "genenv", "dh1", Dest1h.Value.ToString)
+        SaveSetting("AppCan", "genenv", "desp", DestEsp.Value.ToString)
+        SaveSetting("AppCan", "genenv", "log", Logog.Value.ToString)
+        SaveSetting("AppCan", "genenv", "loh", Logoh.Value.ToString)
+        SaveSetting("AppCan", "genenv", "loech", logoEch.Value.ToString)
+
+        SaveSetting("AppCan", "RegPers", "c1x", NumericUpDown1.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c1y", NumericUpDown2.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c2x", NumericUpDown3.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c2y", NumericUpDown4.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c3x", NumericUpDown5.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c3y", NumericUpDown6.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c4x", NumericUpDown7.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c4y", NumericUpDown8.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c5x", NumericUpDown9.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c5y", NumericUpDown10.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c6x", NumericUpDown11.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c6y", NumericUpDown12.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c7x", NumericUpDown13.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c7y", NumericUpDown14.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c8x", NumericUpDown15.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c8y", NumericUpDown16.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c9x", NumericUpDown17.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c9y", NumericUpDown18.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c10x", NumericUpDown19.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "c10y", NumericUpDown20.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "loech1", NumericUpDown21.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "loh1", NumericUpDown22.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "log1", NumericUpDown23.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "loech2", NumericUpDown24.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "loh2", NumericUpDown25.Value.ToString)
+        SaveSetting("AppCan", "RegPers", "log2", NumericUpDown26.Value.ToString)
+
+        SaveSetting("AppCan", "nsect", "IM", cboPrinter.Text)
+        SaveSetting("AppCan", "gen", "laser_centraB", IIf(CheckLaser.Checked, "1", "0"))
+        SaveSetting("AppCan", "gen", "laser_centra_envB", IIf(CheckLaserEnveloppes.Checked, "1", "0"))
+        SaveSetting("AppCan", "gen", "laser_centra_persB", IIf(CheckLaserImprPersos.Checked, "1", "0"))
+        SaveSetting("AppCan", "font", "nom", System.ComponentModel.TypeDescriptor.GetConverter(GetType(Font)).ConvertToInvariantString(TextBox1.Font))
+
+        '============================================================== POUR LA FENETRE PRINCIPALE
+        Form1.DECX = NumericUpDown27.Value
+        Form1.DECY = NumericUpDown28.Value
+        If CheckBoxImpressionLettreCheque.Checked Then
+            Form1.DECX_LETTRE_CHEQUE = NumericUpDecalH.Value
+            Form1.DECY_LETTRE_CHEQUE = NumericUpDecalV.Value
+        Else
+            Form1.DECX_LETTRE_CHEQUE = 0
+            Form1.DECY_LETTRE_CHEQUE = 0
+        End If
+        Form1.CARLIMITATION = TextcarLim.Text
+        Form1.SYMBOLEMONNAIE = TextSymboleMonaie.Text
+        Form1.LabelDevise.Text = Form1.SYMBOLEMONNAIE
+        Form1.MONNAIESING = TextMonnaieSing.Text
+        Form1.MONNAIEPLUR = TextMonnaiePluriel.Text
+        Form1.IMPRIMANTE = cboPrinter.Text
+        Form1.QUALITE_IMPRESSION = ComboPrintResolution.SelectedIndex - 4
+        Form1.FONTCHOISIE = TextBox1.Font
+        Form1.LASERCENTRAL = CheckLaser.Checked
+        Form1.LASERCENTRAL_ENVELOPPES = CheckLaserEnveloppes.Checked
+        Form1.LASERCENTRAL_IMPR_PERSOS = CheckLaserImprPersos.Checked
+        Form1.FORMAT_DATE = ComboFormatDate.Text
+        Form1.NB_ESPACEMENT_DATE = NumericUpDownEspacements.Value
+        Form1.TextBoxSommeChiffre.Text = Form1.convertionChiffreEnLettre(Form1.TextChiffre.Text)
+    End Sub
 
 End Class

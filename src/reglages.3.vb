@@ -200,7 +200,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Close()
     End Sub
 
@@ -218,7 +218,7 @@ Partial Public Class reglages
     ''' <summary>
     ''' Cancelling the dialog leaves both Form1.FONTCHOISIE and the preview unchanged.
     ''' </summary>
-    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim fontDlg As New FontDialog
         fontDlg.Font = Form1.FONTCHOISIE
         If fontDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -231,7 +231,7 @@ Partial Public Class reglages
     ''' This resets the general tab. A new PrintDocument reports the system default printer. If that
     ''' name is not in cboPrinter, the current selection is kept.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         Dim m_DefaultPrinter As String
         Dim i As Integer
@@ -249,8 +249,8 @@ Partial Public Class reglages
         End If
 
         ComboPrintResolution.SelectedIndex = 0
-        ' Only the preview box font is reset here. Form1.FONTCHOISIE keeps its value; Button13
-        ' resets both.
+        ' Only the preview box font is reset here; Form1.FONTCHOISIE takes it when the window
+        ' closes. Button13 resets both at once.
         TextBox1.Font = New System.Drawing.Font("arial", 11)
 
         TextMonnaieSing.Text = "dollar"
@@ -283,7 +283,7 @@ Partial Public Class reglages
     ''' <summary>
     ''' This resets the printer part only. It leaves font, currency and spacing as they are.
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim m_DefaultPrinter As String
         Dim i As Integer
         Dim PrintDoc As New System.Drawing.Printing.PrintDocument
@@ -302,18 +302,18 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Form1.FONTCHOISIE = New System.Drawing.Font("arial", 11)
         TextBox1.Font = New System.Drawing.Font("arial", 11)
 
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         TextMonnaieSing.Text = "dollar"
         TextMonnaiePluriel.Text = "dollars"
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         TextcarLim.Text = "-"
         TextSymboleMonaie.Text = "$"
     End Sub
@@ -322,7 +322,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         NumericUpDown27.Value = 0
         NumericUpDown28.Value = 0
 
@@ -352,7 +352,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub CheckLaser_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckLaser_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckLaser.CheckedChanged
         ' FORMREGLAGELOAD is true while saved values are being put into the controls. It keeps
         ' this warning from appearing when the stored state is loaded.
         If FORMREGLAGELOAD = True Then Exit Sub
@@ -371,7 +371,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub CheckBoxImpressionLettreCheque_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxImpressionLettreCheque_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxImpressionLettreCheque.CheckedChanged
 
         ' The offset fields follow the checkbox before the load test, so they are also enabled or
         ' disabled correctly while saved values are loaded.
@@ -386,7 +386,7 @@ Partial Public Class reglages
 
     End Sub
 
-    Private Sub ComboFormatDate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboFormatDate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboFormatDate.SelectedIndexChanged
 
         ' The examples all show 31 December 2015 in the chosen format. Free entry and any unknown
         ' format clear the example.
@@ -465,7 +465,7 @@ Partial Public Class reglages
     ''' "SL1H", "20". The keys must stay the same as those read by initchampFromRegistry so an
     ''' import reloads them.
     ''' </summary>
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)  'sauvegarder
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click  'sauvegarder
 
         ' If no bank is selected this is -1, and that is what gets written as the first line.
         Dim i As Integer = ComboBanque.SelectedIndex
@@ -544,7 +544,7 @@ Partial Public Class reglages
         End With
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)  'importer
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click  'importer
 
 
         Dim ofd As New OpenFileDialog
