@@ -15,22 +15,20 @@ Public Class ChequeTests
         StringAssert.EndsWith("-07", f.TextBoxSommeChiffre.Text)
     End Sub
 
-    <Test> Public Sub PrintsACheque()
+    <TestCase(True), TestCase(False)> Public Sub PrintsACheque(horizontal As Boolean)
         Dim f = Ui.Main()
         f.TextChiffre.Text = "125,50"
         f.ComboOrdre.Text = "Jean Tremblay"
         f.ComboMemo.Text = "Loyer janvier"
-        For Each radio In {f.RadioButtonHoriz, f.RadioButtonVert}
-            radio.Checked = True
-            Dim pages = 0
-            AddHandler f.PrintDocumentPaysage.PrintPage, Sub() pages += 1
-            AddHandler f.PrintDocumentPortrait.PrintPage, Sub() pages += 1
-            f.Button1.PerformClick()
-            Assert.Greater(pages, 0, "aperçu")
-            Dim text = Ui.Printed(Sub() f.Button4.PerformClick())
-            For Each s In {"Cent vingt cinq dollars", "50", "Jean Tremblay", f.TextDate.Text, "Loyer janvier"}
-                StringAssert.Contains(s, text.Replace(vbLf, " "))
-            Next
+        If horizontal Then f.RadioButtonHoriz.Checked = True Else f.RadioButtonVert.Checked = True
+        Dim pages = 0
+        AddHandler f.PrintDocumentPaysage.PrintPage, Sub() pages += 1
+        AddHandler f.PrintDocumentPortrait.PrintPage, Sub() pages += 1
+        f.Button1.PerformClick()
+        Assert.Greater(pages, 0, "aperçu")
+        Dim text = Ui.Printed(Sub() f.Button4.PerformClick())
+        For Each s In {"Cent vingt cinq dollars", "50", "Jean Tremblay", f.TextDate.Text, "Loyer janvier"}
+            StringAssert.Contains(s, text.Replace(vbLf, " "))
         Next
     End Sub
 

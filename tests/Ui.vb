@@ -30,7 +30,8 @@ Public Module Ui
                 ' Left open a moment, as a user would, so that it draws (a preview renders its pages).
                 If f IsNot Seen Then Seen = f : Ticks = 0
                 Ticks += 1
-                If Ticks < 5 Then Exit For
+                If Ticks = 2 Then f.Refresh()
+                If Ticks < 10 Then Exit For
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Dialogs.Add(f.Text & ": " & If(field Is Nothing, "", CStr(field.GetValue(f))))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
