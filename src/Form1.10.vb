@@ -146,7 +146,8 @@ Partial Public Class Form1
             e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
         End If
         '*******
-        If CheckBox8.Checked Then
+        ' The logo box starts checked (cblog "1") with no logo loaded, so an empty box is skipped.
+        If CheckBox8.Checked AndAlso PictureBox5.Image IsNot Nothing Then
             'LOGO
             Dim px_l, py_l, tx_l, ty_l As Single
             Dim bmp As Bitmap
@@ -158,8 +159,7 @@ Partial Public Class Form1
 
             Dim taille_logo_h, taille_logo_l As Single
             ' Logo height is 60 hundredths of an inch before scaling, and width keeps the image's
-            ' aspect ratio: a 400 x 200 image gives a width of 120. PictureBox5 must hold an image
-            ' whenever CheckBox8 is checked.
+            ' aspect ratio: a 400 x 200 image gives a width of 120.
             taille_logo_h = 60
             taille_logo_l = taille_logo_h * (PictureBox5.Image.Width / PictureBox5.Image.Height)
             Dim ech As Single
@@ -189,6 +189,79 @@ Partial Public Class Form1
         ' Each job prints a single envelope. Extra envelopes come only from
         ' PrinterSettings.Copies.
         e.HasMorePages = False
+    End Sub
+
+    ''' <summary>
+    ''' Landscape envelope: the settings, lines and logo of the portrait page, drawn upright.
+    ''' LASERCENTRAL_ENVELOPPES centres it across 210 mm, as LASERCENTRAL does the landscape cheque.
+    ''' </summary>
+    Private Sub PrintEnveloppePaysage_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintEnveloppePaysage.PrintPage
+        If teststop() Then Exit Sub
+
+        If Not LASERCENTRAL_ENVELOPPES Then
+            DECX_Laser = 0
+        Else
+            DECX_Laser = (210 - LARGEUR_ENVELOPPE) / 2
+        End If
+        DECY_Laser = 0
+
+        Dim hdc As IntPtr = e.Graphics.GetHdc()
+        dpiX = GetDeviceCaps(hdc, LOGPIXELSX)
+        dpiY = GetDeviceCaps(hdc, LOGPIXELSY)
+        marge_physique_gauche = GetDeviceCaps(hdc, PHYSICALOFFSETX) / dpiX * 100
+        marge_physique_haute = GetDeviceCaps(hdc, PHYSICALOFFSETY) / dpiY * 100
+        e.Graphics.ReleaseHdc(hdc)
+
+        Dim px, py, esp As Single
+        Dim i, var_ent As Integer
+        ' Sender lines keep fixed slots at eh1 + n * eesp.
+        px = Val(GetSetting("AppCan", "genenv", "eg1", "28")) + DECX + DECX_Laser
+        py = Val(GetSetting("AppCan", "genenv", "eh1", "10")) + DECY
+        esp = Val(GetSetting("AppCan", "genenv", "eesp", "10"))
+        Dim exp() As CheckBox = {CheckBox9, CheckBox10, CheckBox10a, CheckBox10b}
+        Dim expt() As ComboBox = {ComboBox1, ComboBox2, ComboBox2a, ComboBox2b}
+        For i = 0 To 3
+            If exp(i).Checked Then e.Graphics.DrawString(expt(i).Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((px / 2.54) * 10) - marge_physique_gauche, (((py + i * esp) / 2.54) * 10) - marge_physique_haute)
+        Next
+        ' Recipient lines close up when some are unchecked.
+        px = Val(GetSetting("AppCan", "genenv", "dg1", "100")) + DECX + DECX_Laser
+        py = Val(GetSetting("AppCan", "genenv", "dh1", "50")) + DECY
+        esp = Val(GetSetting("AppCan", "genenv", "desp", "9"))
+        Dim dest() As CheckBox = {CheckBox11, CheckBox12, CheckBox13, CheckBox14, CheckBox15}
+        Dim destt() As ComboBox = {ComboDest1, ComboDest2, ComboDest3, ComboDest4, ComboDest5}
+        For i = 0 To 4
+            If dest(i).Checked Then
+                e.Graphics.DrawString(destt(i).Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((px / 2.54) * 10) - marge_physique_gauche, (((py + var_ent * esp) / 2.54) * 10) - marge_physique_haute)
+                var_ent = var_ent + 1
+            End If
+        Next
+        If CheckBox8.Checked AndAlso PictureBox5.Image IsNot Nothing Then
+            'LOGO
+            Dim tx_l As Single = ((Val(GetSetting("AppCan", "genenv", "log", "6")) + DECX + DECX_Laser) / 2.54) * 10 - marge_physique_gauche
+            Dim ty_l As Single = ((Val(GetSetting("AppCan", "genenv", "loh", "6")) + DECY) / 2.54) * 10 - marge_physique_haute
+            Dim ech As Single = GetSetting("AppCan", "genenv", "loech", "1")
+            Dim taille_logo_h As Single = 60 * ech
+            Dim taille_logo_l As Single = taille_logo_h * (PictureBox5.Image.Width / PictureBox5.Image.Height)
+            e.Graphics.DrawImage(PictureBox5.Image, tx_l, ty_l, taille_logo_l, taille_logo_h)
+        End If
+        e.HasMorePages = False
+    End Sub
+
+    ''' <summary>
+    ''' Envelope formats in millimetres, width then height: DL 220 x 110, C5 229 x 162. The index
+    ''' is saved for Form1_Load.
+    ''' </summary>
+    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
+        Select Case ComboBox3.SelectedIndex
+            Case 0
+                LARGEUR_ENVELOPPE = 220
+                HAUTEUR_ENVELOPPE = 110
+            Case 1
+                LARGEUR_ENVELOPPE = 229
+                HAUTEUR_ENVELOPPE = 162
+        End Select
+        SaveSetting("AppCan", "PersoEnv", "for", ComboBox3.SelectedIndex.ToString)
+        Lancer_Apercu_enveloppe_mini()
     End Sub
 
 
@@ -311,6 +384,12 @@ Partial Public Class Form1
     End Sub
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Imprimer_Enveloppe()
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click, RèglagesEnveloppesToolStripMenuItem.Click, ToolStripMenuItem2.Click, RéglagesToolStripMenuItem.Click
+        ' Opens the settings dialog on the envelope tab (2), the custom print tab (3) or the general tab (4).
+        reglages.TabControl1.SelectTab(If(sender Is ToolStripMenuItem2, 3, If(sender Is RéglagesToolStripMenuItem, 4, 2)))
+        reglages.ShowDialog()
     End Sub
 
 
@@ -505,6 +584,88 @@ Partial Public Class Form1
         reglages.TabControl1.SelectTab(3)
         reglages.ShowDialog()
 
+    End Sub
+
+    ''' <summary>
+    ''' Custom page: each checked field at its RegPers position (millimetres, defaults as reglages
+    ''' reads them), then the two logos, 60 hundredths of an inch high times their scale.
+    ''' LASERCENTRAL_IMPR_PERSOS centres the page across 210 mm, as LASERCENTRAL does the cheque.
+    ''' </summary>
+    Private Sub PrintPersonnalise_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintPersonnalise.PrintPage
+        If LASERCENTRAL_IMPR_PERSOS = False Then
+            DECX_Laser = 0
+        Else
+            DECX_Laser = (210 - NumericUpDown2.Value) / 2
+        End If
+        DECY_Laser = 0
+
+        Dim hdc As IntPtr = e.Graphics.GetHdc()
+        dpiX = GetDeviceCaps(hdc, LOGPIXELSX)
+        dpiY = GetDeviceCaps(hdc, LOGPIXELSY)
+        marge_physique_gauche = GetDeviceCaps(hdc, PHYSICALOFFSETX) / dpiX * 100
+        marge_physique_haute = GetDeviceCaps(hdc, PHYSICALOFFSETY) / dpiY * 100
+        e.Graphics.ReleaseHdc(hdc)
+
+        Dim X, Y, h As Single
+        Dim defx() As String = {"10", "80", "10", "80", "10", "80", "10", "80", "10", "80"}
+        Dim defy() As String = {"15", "15", "30", "30", "45", "45", "60", "60", "75", "75"}
+        Dim champs() As TextBox = {TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, TextBox14, TextBox15}
+        Dim cases() As CheckBox = {CheckBox16, CheckBox17, CheckBox18, CheckBox19, CheckBox20, CheckBox21, CheckBox22, CheckBox23, CheckBox24, CheckBox25}
+        For i As Integer = 0 To 9
+            If cases(i).Checked Then
+                X = Val(GetSetting("AppCan", "RegPers", "c" & (i + 1) & "x", defx(i))) + DECX + DECX_Laser
+                Y = Val(GetSetting("AppCan", "RegPers", "c" & (i + 1) & "y", defy(i))) + DECY
+                e.Graphics.DrawString(champs(i).Text, FONTCHOISIE, Brushes.Black, ((X / 2.54) * 10) - marge_physique_gauche, ((Y / 2.54) * 10) - marge_physique_haute)
+            End If
+        Next
+
+        Dim logos() As PictureBox = {PictureBox6, PictureBox7}
+        Dim caseslogo() As CheckBox = {CheckBox26, CheckBox27}
+        Dim defh() As String = {"6", "75"}
+        For i As Integer = 0 To 1
+            ' Both logo boxes start checked with no logo loaded, so an empty box is skipped.
+            If caseslogo(i).Checked AndAlso logos(i).Image IsNot Nothing Then
+                X = ((Val(GetSetting("AppCan", "RegPers", "log" & (i + 1), "125")) + DECX + DECX_Laser) / 2.54) * 10 - marge_physique_gauche
+                Y = ((Val(GetSetting("AppCan", "RegPers", "loh" & (i + 1), defh(i))) + DECY) / 2.54) * 10 - marge_physique_haute
+                h = 60 * CSng(GetSetting("AppCan", "RegPers", "loech" & (i + 1), "1"))
+                e.Graphics.DrawImage(logos(i).Image, X, Y, CSng(h * logos(i).Image.Width / logos(i).Image.Height), h)
+            End If
+        Next
+        e.HasMorePages = False
+    End Sub
+
+    ''' <summary>
+    ''' Button19 previews the custom page and Button21 prints it, after the licence checks of the
+    ''' other print jobs. The page is NumericUpDown2 by NumericUpDown1 millimetres.
+    ''' </summary>
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click, Button21.Click
+        If STATUTLICENCE = 2 Then
+            CommanderPro.ShowDialog()
+            Exit Sub
+        End If
+        If Not secondniveau(21) Then Exit Sub
+
+        With PrintPersonnalise
+            .PrinterSettings.PrinterName = IMPRIMANTE
+            .DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies3.Value)
+            .DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
+            .DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
+            .DefaultPageSettings.PaperSize = New PaperSize
+            .DefaultPageSettings.PaperSize.Height = NumericUpDown1.Value * 3.98
+            .DefaultPageSettings.PaperSize.Width = NumericUpDown2.Value * 3.98
+        End With
+        If sender Is Button21 Then
+            PrintPersonnalise.Print()
+        Else
+            PrintPreviewDialog1.Document = PrintPersonnalise
+            PrintPreviewDialog1.ShowIcon = False
+            PrintPreviewDialog1.Top = 0
+            PrintPreviewDialog1.Left = 0
+            PrintPreviewDialog1.Height = NumericUpDown1.Value * 5
+            PrintPreviewDialog1.Width = NumericUpDown2.Value * 5
+            PrintPreviewDialog1.PrintPreviewControl.Zoom = 1
+            PrintPreviewDialog1.ShowDialog()
+        End If
     End Sub
 
     Private Sub NumericUpDown1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown1.LostFocus

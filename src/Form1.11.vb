@@ -401,8 +401,59 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub ComboDest1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboDest1.SelectedIndexChanged
+    Private Sub ComboDest1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboDest1.SelectedIndexChanged, ComboDest1.TextChanged, ComboDest2.SelectedIndexChanged, ComboDest2.TextChanged, ComboDest3.SelectedIndexChanged, ComboDest3.TextChanged, ComboDest4.SelectedIndexChanged, ComboDest4.TextChanged, ComboDest5.SelectedIndexChanged, ComboDest5.TextChanged, ComboBox1.SelectedIndexChanged, ComboBox1.TextChanged, ComboBox2.SelectedIndexChanged, ComboBox2.TextChanged, ComboBox2a.SelectedIndexChanged, ComboBox2a.TextChanged, ComboBox2b.SelectedIndexChanged, ComboBox2b.TextChanged, Button14.Click
+        Lancer_Apercu_enveloppe_mini()
+    End Sub
 
+    ''' <summary>
+    ''' Key prefix of an address list under AppCan/PersoEnv, as Form1_Load reads them: exp1 to exp4
+    ''' for the sender lines, dest1 to dest5 for the recipient lines.
+    ''' </summary>
+    Private Function CleAdresse(ByVal liste As Object) As String
+        Dim listes() As ComboBox = {ComboBox1, ComboBox2, ComboBox2a, ComboBox2b, ComboDest1, ComboDest2, ComboDest3, ComboDest4, ComboDest5}
+        Return Split("exp1 exp2 exp3 exp4 dest1 dest2 dest3 dest4 dest5")(Array.IndexOf(listes, liste))
+    End Function
+
+    ''' <summary>
+    ''' Stores a new address on top of its list, as ComboOrdre_LostFocus does: 30 slots for a
+    ''' sender line, 100 for a recipient line.
+    ''' </summary>
+    Private Sub ComboAdresse_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.LostFocus, ComboBox2.LostFocus, ComboBox2a.LostFocus, ComboBox2b.LostFocus, ComboDest1.LostFocus, ComboDest2.LostFocus, ComboDest3.LostFocus, ComboDest4.LostFocus, ComboDest5.LostFocus
+        Dim nvoel As String = sender.Text
+        Dim cle As String = CleAdresse(sender)
+        Dim nb As Integer = If(cle.StartsWith("exp"), 30, 100)
+        Dim memo(nb) As String
+        Dim i As Integer
+
+        If Trim(nvoel) = "" Then Exit Sub
+        For i = 1 To nb
+            memo(i) = GetSetting("AppCan", "PersoEnv", cle + Str(i), "")
+            If Trim(UCase(nvoel)) = Trim(UCase(memo(i))) Then Exit Sub
+        Next i
+        'sauver la valeur en top de liste
+        For i = nb To 2 Step -1
+            SaveSetting("AppCan", "PersoEnv", cle + Str(i), memo(i - 1))
+        Next i
+        SaveSetting("AppCan", "PersoEnv", cle + " 1", nvoel)
+    End Sub
+
+    ''' <summary>
+    ''' Delete removes the chosen address from its list, as ComboOrdre_KeyDown does.
+    ''' </summary>
+    Private Sub ComboAdresse_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown, ComboBox2.KeyDown, ComboBox2a.KeyDown, ComboBox2b.KeyDown, ComboDest1.KeyDown, ComboDest2.KeyDown, ComboDest3.KeyDown, ComboDest4.KeyDown, ComboDest5.KeyDown
+        If (e.KeyCode = Keys.Delete) Then
+            ' La touche SUPPR a été pressée
+            Dim liste As ComboBox = sender
+            Dim supp As String = liste.SelectedItem
+
+            If supp <> Nothing Then
+                If (supp = liste.SelectedText) Or (liste.SelectionLength = 0) Then
+                    If MessageBox.Show("Voulez-vous supprimer de la liste l'adresse " + supp, NOMPROGRAMME, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.No Then Exit Sub
+                    supprimer_reg(supp, "AppCan", "PersoEnv", CleAdresse(liste))
+                    liste.Items.Remove(supp)
+                End If
+            End If
+        End If
     End Sub
 
 
@@ -439,6 +490,12 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
+        If Not CheckBox10.Checked Then
+            ComboBox2.Text = ""
+        End If
+    End Sub
+
     Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
         If Not CheckBox9.Checked Then
             ComboBox1.Text = ""
@@ -454,6 +511,18 @@ Partial Public Class Form1
     Private Sub CheckBox10b_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10b.CheckedChanged
         If Not CheckBox10b.Checked Then
             ComboBox2b.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox16.CheckedChanged
+        If Not CheckBox16.Checked Then
+            TextBox6.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox17.CheckedChanged
+        If Not CheckBox17.Checked Then
+            TextBox7.Text = ""
         End If
     End Sub
 
@@ -499,7 +568,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click
+    Private Sub CheckBox25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox25.CheckedChanged
+        If Not CheckBox25.Checked Then
+            TextBox15.Text = ""
+        End If
+    End Sub
+
+    Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click, ImpressionEnMasseToolStripMenuItem.Click
         Try
             Impression_masse.ShowDialog()
         Catch ex As Exception
@@ -509,7 +584,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub HistoriqueDesChèquesImprimésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HistoriqueDesChèquesImprimésToolStripMenuItem.Click
+    Private Sub HistoriqueDesChèquesImprimésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HistoriqueDesChèquesImprimésToolStripMenuItem.Click, PictureBox20.Click
         Try
             historique.ShowDialog()
         Catch ex As Exception
@@ -621,6 +696,19 @@ Partial Public Class Form1
     Private Sub Button24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         MsgBox("DECX_LETTRE_CHEQUE=" & DECX_LETTRE_CHEQUE & vbCrLf & _
                "DECY_LETTRE_CHEQUE=" & DECY_LETTRE_CHEQUE)
+    End Sub
+
+    Private Sub VersionComplèteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersionComplèteToolStripMenuItem.Click
+        CommanderPro.ShowDialog()
+    End Sub
+
+    Private Sub DévérToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DévérToolStripMenuItem.Click
+        deve.ShowDialog()
+    End Sub
+
+    Private Sub ContacterLauteurToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContacterLauteurToolStripMenuItem.Click
+        ' The address that the licence messages give.
+        SendMail("contact@editeur.example")
     End Sub
 
     Private Sub TextDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextDate.TextChanged

@@ -9,7 +9,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         PrintPreviewControl1.Document = PrintDocumentPaysage
         PrintPreviewControl1.InvalidatePreview()
 
@@ -355,9 +355,10 @@ Partial Public Class Form1
         TextBoxSommeChiffre.Text = convertionChiffreEnLettre(TextChiffre.Text)
     End Sub
 
-    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click, Button22.Click
         Dim aujourdhui As Date = Date.Now()
-        TextDate.Text = FormaterDate(FORMAT_DATE)
+        ' Button7 dates the cheque, Button22 its back.
+        If sender Is Button22 Then TBDate.Text = FormaterDate(FORMAT_DATE) Else TextDate.Text = FormaterDate(FORMAT_DATE)
     End Sub
     Function FormaterDate(ByVal fformat As String) As String
         Dim date_formater As String 'déclare une nouvelle date au format texte

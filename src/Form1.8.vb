@@ -90,7 +90,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click, RéglageChèqueToolStripMenuItem.Click
         ' Opens the settings dialog on its first tab and waits until it is closed.
         reglages.TabControl1.SelectTab(0)
         reglages.ShowDialog()
@@ -443,7 +443,7 @@ Partial Public Class Form1
         SaveSetting("AppCan", "ima", "impima", CStr(CheckBox1.CheckState))
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click, RèglagesDosDeChèquesToolStripMenuItem.Click
         ' Opens the settings dialog on its second tab and waits until it is closed.
         reglages.TabControl1.SelectTab(1)
         reglages.ShowDialog()
@@ -556,8 +556,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBNumCompte.SelectedIndexChanged
-
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBNumCompte.SelectedIndexChanged, CBNumCompte.TextChanged, CBNumCompte.TextUpdate, CBNomTitulaire.SelectedIndexChanged, CBNomTitulaire.TextChanged, CBNomTitulaire.TextUpdate, CBNbCopies.ValueChanged
+        Lancer_Apercu_mini()
     End Sub
 
 
@@ -711,7 +711,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
 
         PrintPreviewControl1.Document = PrintDocumentPaysage
         PrintPreviewControl1.InvalidatePreview()

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' Draws each enabled label/value pair and the signature at its saved position. This handler
     ''' adds no DECX, DECY or DECX_Laser, so positions come from the settings alone.
     ''' </summary>
-    Private Sub PrintDocumentDosDeCheque_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocumentDosDeCheque_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentDosdeChequePortrait.PrintPage
 
 
         Dim dpi As Single
@@ -305,6 +305,15 @@ Partial Public Class Form1
 
     Private Sub TabControl1_Selected(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
 
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the small preview of the page shown, when the window opens and on each change of
+    ''' page: the back's in PrintPreviewControl1, the envelope's in PrintPreviewControl2.
+    ''' </summary>
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged, Me.Shown
+        If TabControl1.SelectedTab.Contains(PrintPreviewControl1) Then Lancer_Apercu_mini()
+        If TabControl1.SelectedTab.Contains(PrintPreviewControl2) Then Lancer_Apercu_enveloppe_mini()
     End Sub
 
     ''' <summary>

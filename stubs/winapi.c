@@ -1,6 +1,14 @@
-/* Stand-in for the Windows DLL functions the program declares (gdi32.dll GetDeviceCaps), built
- * off Windows and mapped in by the dllmap of CHEQUEEXPRESS.exe.config. Under Mono the HDC of
- * Graphics.GetHdc is libgdiplus's graphics object, so the resolution is read from it. */
+/* Stand-in for the Windows DLL functions the program declares (gdi32.dll GetDeviceCaps, shell32.dll
+ * ShellExecuteA), built off Windows and mapped in by the dllmap of CHEQUEEXPRESS.exe.config. Under
+ * Mono the HDC of Graphics.GetHdc is libgdiplus's graphics object, so the resolution is read from it.
+ * ShellExecuteA hands the file or link to xdg-open (Debian's xdg-utils). */
+
+#define _GNU_SOURCE
+#include <errno.h>
+#include <fcntl.h>
+#include <strings.h>
+#include <sys/wait.h>
+#include <unistd.h>
 
 typedef void *GpGraphics;
 extern int GdipGetDC(GpGraphics graphics, void **hdc);
@@ -108,4 +116,52 @@ int GdipDrawString(void *graphics, const unsigned short *text, int length, void 
     GdipRestoreGraphics(graphics, state);
     GdipDeleteStringFormat(horizontal);
     return status;
+}
+
+#define SE_ERR_FNF 2
+#define SE_ERR_ACCESSDENIED 5
+#define SE_ERR_OOM 8
+#define SE_ERR_NOASSOC 31
+
+/* Opens file (a path or a link such as mailto:) as the desktop does, without waiting for the
+ * program that opens it: above 32 once xdg-open has started, else ShellExecute's error code.
+ * Only the verb "open" is known; the parameters, folder and show command are not used. */
+int ShellExecuteA(int hwnd, const char *operation, const char *file, const char *parameters,
+                  const char *directory, int show)
+{
+    int fd[2], err = 0;
+    pid_t pid;
+
+    if (!file || !*file)
+        return SE_ERR_FNF;
+    if (operation && *operation && strcasecmp(operation, "open") != 0)
+        return SE_ERR_NOASSOC;
+    if (pipe2(fd, O_CLOEXEC) != 0)
+        return SE_ERR_OOM;
+    /* The child starts xdg-open in a grandchild and leaves at once, so no zombie is left behind;
+     * the pipe closes on a successful exec, or carries exec's errno. */
+    pid = fork();
+    if (pid == 0) {
+        pid = fork();
+        if (pid == 0) {
+            char *argv[] = {"xdg-open", (char *)file, 0};
+            execvp("xdg-open", argv);
+        }
+        if (pid <= 0) {
+            err = errno;
+            write(fd[1], &err, sizeof err);
+        }
+        _exit(0);
+    }
+    close(fd[1]);
+    if (pid > 0) {
+        waitpid(pid, 0, 0);
+        if (read(fd[0], &err, sizeof err) != sizeof err)
+            err = 0;
+    } else
+        err = ENOMEM;
+    close(fd[0]);
+    if (err == 0)
+        return 33;
+    return err == ENOENT ? SE_ERR_NOASSOC : err == EACCES ? SE_ERR_ACCESSDENIED : SE_ERR_OOM;
 }
