@@ -369,6 +369,8 @@ Partial Public Class Form1
             PrintEnveloppePaysage.DefaultPageSettings.PaperSize = New PaperSize
             PrintEnveloppePaysage.DefaultPageSettings.PaperSize.Height = HAUTEUR_ENVELOPPE * 3.98
             PrintEnveloppePaysage.DefaultPageSettings.PaperSize.Width = LARGEUR_ENVELOPPE * 3.98
+            ' A preview leaves its own controller on the document under Mono: print through the standard one.
+            PrintEnveloppePaysage.PrintController = New StandardPrintController
             PrintEnveloppePaysage.Print()
 
         Else 'format portrait
@@ -379,6 +381,7 @@ Partial Public Class Form1
             PrintEnveloppePortrait.DefaultPageSettings.PaperSize = New PaperSize
             PrintEnveloppePortrait.DefaultPageSettings.PaperSize.Height = LARGEUR_ENVELOPPE * 3.98
             PrintEnveloppePortrait.DefaultPageSettings.PaperSize.Width = HAUTEUR_ENVELOPPE * 3.98
+            PrintEnveloppePortrait.PrintController = New StandardPrintController
             PrintEnveloppePortrait.Print()
         End If
     End Sub
@@ -655,6 +658,8 @@ Partial Public Class Form1
             .DefaultPageSettings.PaperSize.Width = NumericUpDown2.Value * 3.98
         End With
         If sender Is Button21 Then
+            ' A preview leaves its own controller on the document under Mono: print through the standard one.
+            PrintPersonnalise.PrintController = New StandardPrintController
             PrintPersonnalise.Print()
         Else
             PrintPreviewDialog1.Document = PrintPersonnalise

@@ -425,7 +425,7 @@ Partial Public Class Form1
         Dim memo(nb) As String
         Dim i As Integer
 
-        If Trim(nvoel) = "" Then Exit Sub
+        If Trim(nvoel) = "" Or APERCU_EN_COURS Then Exit Sub
         For i = 1 To nb
             memo(i) = GetSetting("AppCan", "PersoEnv", cle + Str(i), "")
             If Trim(UCase(nvoel)) = Trim(UCase(memo(i))) Then Exit Sub

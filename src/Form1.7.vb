@@ -155,6 +155,7 @@ Partial Public Class Form1
             Me.PrintPreviewControl1.Document = PrintDocumentDosdeChequePortrait
             Me.PrintPreviewControl1.InvalidatePreview()
         End If
+        Dessiner_Apercu(PrintPreviewControl1)
 
     End Sub
     Private Sub Lancer_Apercu_enveloppe_mini()
@@ -179,7 +180,27 @@ Partial Public Class Form1
             Me.PrintPreviewControl2.Document = PrintEnveloppePortrait
             Me.PrintPreviewControl2.InvalidatePreview()
         End If
+        Dessiner_Apercu(PrintPreviewControl2)
 
+    End Sub
+
+    Private APERCU_EN_COURS As Boolean
+
+    ''' <summary>
+    ''' Under Mono a preview is drawn through a status window that takes the focus from the field
+    ''' being typed in. The small preview is drawn at once, while APERCU_EN_COURS tells the lists'
+    ''' LostFocus to store nothing, and the focus goes back to the list, with its caret.
+    ''' </summary>
+    Private Sub Dessiner_Apercu(ByVal apercu As PrintPreviewControl)
+        Dim champ As ComboBox = TryCast(ActiveControl, ComboBox)
+        Dim debut As Integer = If(champ Is Nothing, 0, champ.SelectionStart)
+        APERCU_EN_COURS = True
+        apercu.Update()
+        APERCU_EN_COURS = False
+        If champ IsNot Nothing AndAlso Not champ.Focused Then
+            champ.Focus()
+            champ.SelectionStart = debut
+        End If
     End Sub
     Private Sub Aperçu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aperçu.Click
         Lancer_Apercu_mini()

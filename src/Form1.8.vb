@@ -522,6 +522,7 @@ Partial Public Class Form1
         nvoel = CBNumCompte.Text
 
         dej_present = False
+        If APERCU_EN_COURS Then Exit Sub
 
         If Trim(nvoel) = "" Then
             dej_present = True
@@ -596,6 +597,7 @@ Partial Public Class Form1
         nvoel = CBNomTitulaire.Text
 
         dej_present = False
+        If APERCU_EN_COURS Then Exit Sub
 
         If Trim(nvoel) = "" Then
             dej_present = True
