@@ -369,7 +369,7 @@ Partial Public Class Form1
             PrintEnveloppePaysage.DefaultPageSettings.PaperSize = New PaperSize
             PrintEnveloppePaysage.DefaultPageSettings.PaperSize.Height = HAUTEUR_ENVELOPPE * 3.98
             PrintEnveloppePaysage.DefaultPageSettings.PaperSize.Width = LARGEUR_ENVELOPPE * 3.98
-            ' A preview leaves its own controller on the document under Mono: print through the standard one.
+            ' A preview leaves its own controller on the document (Mono): print to the printer.
             PrintEnveloppePaysage.PrintController = New StandardPrintController
             PrintEnveloppePaysage.Print()
 
@@ -381,6 +381,7 @@ Partial Public Class Form1
             PrintEnveloppePortrait.DefaultPageSettings.PaperSize = New PaperSize
             PrintEnveloppePortrait.DefaultPageSettings.PaperSize.Height = LARGEUR_ENVELOPPE * 3.98
             PrintEnveloppePortrait.DefaultPageSettings.PaperSize.Width = HAUTEUR_ENVELOPPE * 3.98
+            ' A preview leaves its own controller on the document (Mono): print to the printer.
             PrintEnveloppePortrait.PrintController = New StandardPrintController
             PrintEnveloppePortrait.Print()
         End If
@@ -658,7 +659,7 @@ Partial Public Class Form1
             .DefaultPageSettings.PaperSize.Width = NumericUpDown2.Value * 3.98
         End With
         If sender Is Button21 Then
-            ' A preview leaves its own controller on the document under Mono: print through the standard one.
+            ' A preview leaves its own controller on the document (Mono): print to the printer.
             PrintPersonnalise.PrintController = New StandardPrintController
             PrintPersonnalise.Print()
         Else

@@ -282,7 +282,7 @@ Partial Public Class Form1
                 .DefaultPageSettings.PaperSize = New PaperSize()
                 .DefaultPageSettings.PaperSize.Height = CInt(3.98 * Hpap)
                 .DefaultPageSettings.PaperSize.Width = CInt(3.98 * Lpap)
-                ' A preview leaves its own controller on the document under Mono: print through the standard one.
+                ' A preview leaves its own controller on the document (Mono): print to the printer.
                 .PrintController = New StandardPrintController
                 .Print()
             End With
@@ -296,6 +296,7 @@ Partial Public Class Form1
                 .DefaultPageSettings.PaperSize = New PaperSize()
                 .DefaultPageSettings.PaperSize.Height = 689
                 .DefaultPageSettings.PaperSize.Width = 314
+                ' A preview leaves its own controller on the document (Mono): print to the printer.
                 .PrintController = New StandardPrintController
                 .Print()
 
