@@ -36,7 +36,7 @@ Public Class MainWindowTests
         StringAssert.Contains("655 x 464 pts", Pdf("pdfinfo"))
         f.ComboBox3.SelectedIndex = 0
         f.IMPRESSION_ENVELOPPE_VERTICALE = 1
-        Ui.Printed(Sub() f.Button16.PerformClick())
+        StringAssert.Contains("Jean Tremblay", Ui.Printed(Sub() f.Button16.PerformClick()))
         StringAssert.Contains("315 x 630 pts", Pdf("pdfinfo"))
         Assert.AreEqual("0", GetSetting("AppCan", "PersoEnv", "for"))
     End Sub
