@@ -8,4 +8,4 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:98; sleep 1
 fi
 export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
-cd src/bin/Debug/net48 && exec mono CHEQUEEXPRESS.exe "$@"
+cd src/bin/Debug/net48 && LANG=fr_FR.UTF-8 exec mono CHEQUEEXPRESS.exe "$@"

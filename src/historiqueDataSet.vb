@@ -13,8 +13,9 @@ Public Class historiqueDataSet
         id.AutoIncrement = True
         id.AutoIncrementSeed = -1
         id.AutoIncrementStep = -1
+        ' DateC is a date, as the exports read it; the stored text is converted in the table's locale on Fill.
         For Each nom As String In {"DateC", "Montant", "Destinataire", "Commentaire", "Cheque"}
-            Historique.Columns.Add(nom, GetType(String))
+            Historique.Columns.Add(nom, If(nom = "DateC", GetType(Date), GetType(String)))
         Next
         Historique.PrimaryKey = {id}
         Me.Tables.Add(Historique)

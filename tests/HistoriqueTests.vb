@@ -74,12 +74,12 @@ Public Class HistoriqueTests
     End Function
 
     <Test> Public Sub ExportsWriteRowsInDisplayOrder()
+        Ui.Main().TextDate.Text = "15/12/2026" ' past the 12th: read in en-US, the day would be the month
         Dim h = Fenetre(2)
         h.DataGridView1.Columns("DestinataireDataGridViewTextBoxColumn").DisplayIndex = 1
         Dim attendu = {"Date" & vbTab & "Bénéficiaire" & vbTab & "Montant" & vbTab & "Mémo" & vbTab & "N° Chèque",
-                       Today.ToString("dd/MM/yyyy") & vbTab & "Payé 2" & vbTab & "2,00" & vbTab & "Mémo 2" & vbTab}
-        ' Calc first: the Excel export leaves the thread in fr-FR, where this culture's stored dates don't parse.
-        For Each clic As Action In {Sub() h.ExporterVersOpenOfficeCalcToolStripMenuItem.PerformClick(), Sub() h.ToolStripButton1.PerformButtonClick()}
+                       "15/12/2026" & vbTab & "Payé 2" & vbTab & "2,00" & vbTab & "Mémo 2" & vbTab}
+        For Each clic As Action In {Sub() h.ToolStripButton1.PerformButtonClick(), Sub() h.ExporterVersOpenOfficeCalcToolStripMenuItem.PerformClick()}
             Dim lignes = Exporte(h, clic)
             Assert.AreEqual(3, lignes.Length)
             Assert.AreEqual(attendu, {lignes(0), lignes(2)})

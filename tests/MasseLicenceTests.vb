@@ -28,7 +28,7 @@ Public Class MasseLicenceTests
         Dim travaux = 0, pages = 0
         AddHandler m.PrintDocumentPortrait_masse.BeginPrint, Sub() travaux += 1
         AddHandler m.PrintDocumentPortrait_masse.PrintPage, Sub() pages += 1
-        Ui.Printed(Sub() m.Button4.PerformClick())
+        StringAssert.Contains("Mille six cents dollars", Ui.Printed(Sub() m.Button4.PerformClick()))
         Assert.That(Ui.Dialogs, Has.Some.Contains(" 3 chèques"))
         Assert.AreEqual({3, 3}, {travaux, pages}) ' one job per cheque, one page each
         Dim t As New historiqueDataSet, a As New historiqueDataSetTableAdapters.HistoriqueTableAdapter
@@ -37,6 +37,7 @@ Public Class MasseLicenceTests
         Assert.AreEqual(3, t.Historique.Rows.Count)
         ' The third cheque has no memo in the file: the window's is printed and recorded.
         Assert.AreEqual("Bureau", t.Historique.Select("Destinataire = 'Marie Gagnon'")(0)("Commentaire"))
+        Assert.AreEqual("1" & Chr(160) & "600", t.Historique.Select("Destinataire = 'Hydro Montréal'")(0)("Montant")) ' French group separator
     End Sub
 
     <Test> Public Sub LotFauxRefuse()

@@ -14,7 +14,7 @@ export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
 pass=0; fail=0
 for t in $(cd $bin && mono Tests.exe --list | grep -E "${1:-.}"); do
   home=$(mktemp -d)
-  if (cd $bin && HOME=$home timeout 300 mono Tests.exe "$t" > $home/out.txt 2>&1); then
+  if (cd $bin && HOME=$home LANG=fr_FR.UTF-8 timeout 300 mono Tests.exe "$t" > $home/out.txt 2>&1); then
     pass=$((pass+1)); echo "ok   $t"
   else
     fail=$((fail+1)); echo "FAIL $t"; tail -40 $home/out.txt
