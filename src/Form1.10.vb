@@ -327,6 +327,8 @@ Partial Public Class Form1
             PrintEnveloppePaysage.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies2.Value)
             PrintEnveloppePaysage.DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
             PrintEnveloppePaysage.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
+            ' A preview leaves its own controller on the document (Mono): print to the printer.
+            PrintEnveloppePaysage.PrintController = New StandardPrintController
             PrintPreviewDialog1.ShowDialog()
 
         Else 'Format Portrait
@@ -346,6 +348,8 @@ Partial Public Class Form1
             PrintEnveloppePortrait.DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
             PrintEnveloppePortrait.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
             PrintEnveloppePortrait.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies2.Value)
+            ' A preview leaves its own controller on the document (Mono): print to the printer.
+            PrintEnveloppePortrait.PrintController = New StandardPrintController
             PrintPreviewDialog1.ShowDialog()
         End If
     End Sub

@@ -195,6 +195,8 @@ Partial Public Class Form1
         Dim champ As ComboBox = TryCast(ActiveControl, ComboBox)
         Dim debut As Integer = If(champ Is Nothing, 0, champ.SelectionStart)
         APERCU_EN_COURS = True
+        ' The preview window leaves its own controller on the document (Mono): draw through this one's.
+        apercu.Document.PrintController = New StandardPrintController
         apercu.Update()
         APERCU_EN_COURS = False
         If champ IsNot Nothing AndAlso Not champ.Focused Then

@@ -211,6 +211,8 @@ Partial Public Class Form1
                 .DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
 
 
+                ' A preview leaves its own controller on the document (Mono): print to the printer.
+                .PrintController = New StandardPrintController
                 PrintPreviewDialog1.ShowDialog()
             End With
 
@@ -238,6 +240,8 @@ Partial Public Class Form1
                 .DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies.Value)
                 .DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
 
+                ' A preview leaves its own controller on the document (Mono): print to the printer.
+                .PrintController = New StandardPrintController
                 PrintPreviewDialog1.ShowDialog()
             End With
 

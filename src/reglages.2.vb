@@ -432,6 +432,17 @@ Partial Public Class reglages
     End Sub
 
     ''' <summary>
+    ''' Under Mono a tab selected while the dialog is closed brings up no page of its own: the
+    ''' pages shown at earlier openings stay up over it. Only the selected tab's page is left up.
+    ''' </summary>
+    Private Sub reglages_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
+        For Each page As TabPage In TabControl1.TabPages
+            If page IsNot TabControl1.SelectedTab Then page.Hide()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Saves what the five tabs show, each under the key reglages_Load reads it from, and hands
     ''' the new values to the running Form1, which otherwise reads them only at its own load.
     ''' </summary>

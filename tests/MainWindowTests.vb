@@ -73,11 +73,16 @@ Public Class MainWindowTests
         StringAssert.Contains("image", Pdf("pdfimages", "-list").Split(CChar(vbLf)).Skip(2).First())
     End Sub
 
-    <Test> Public Sub EnvelopeSettingsMenuOpensItsTab()
+    ' The back's preview window, after a back and a custom page previewed, draws the back's page.
+    <Test> Public Sub BackPreviewWindowDrawsItsPage()
         Dim f = Ui.Main()
-        f.RèglagesEnveloppesToolStripMenuItem.PerformClick()
-        Assert.AreEqual(2, CHEQUE_EXPRESS.My.MyProject.Forms.reglages.TabControl1.SelectedIndex)
-        Assert.AreEqual(1, Ui.Dialogs.Count)
+        For Each b In {f.Button9, f.Button19, f.Button9}
+            f.TabControl1.SelectedTab = If(b Is f.Button9, f.TabPage2, f.TabPage4)
+            b.PerformClick()
+        Next
+        Dim fenetre = GetType(PrintPreviewControl).GetField("controller", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.PrintPreviewDialog1.PrintPreviewControl)
+        Assert.AreEqual(New Size(318, 696), CType(fenetre, Printing.PreviewPrintController).GetPreviewPageInfo().Single().PhysicalSize)
+        Assert.That(Ui.Dialogs, Has.None.StartsWith("Error"))
     End Sub
 
 End Class

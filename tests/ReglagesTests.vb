@@ -39,6 +39,15 @@ Public Class ReglagesTests
                  End Sub)
     End Sub
 
+    <Test> Public Sub ReopenedOnAnotherTabShowsItsPage()
+        Dim f = Ui.Main()
+        f.Button6.PerformClick()
+        Dim pages As Boolean() = Nothing
+        InDialog(Sub(g) pages = (From p As TabPage In CType(g, CHEQUE_EXPRESS.reglages).TabControl1.TabPages Select p.Visible).ToArray())
+        f.RèglagesEnveloppesToolStripMenuItem.PerformClick()
+        Assert.AreEqual({False, False, True, False, False}, pages)
+    End Sub
+
     <Test> Public Sub PositionSavedOnCloseMovesTheChequeText()
         Dim f = Ui.Main()
         f.RadioButtonHoriz.Checked = True

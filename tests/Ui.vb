@@ -25,7 +25,7 @@ Public Module Ui
     Private Seen As Form, Ticks As Integer
 
     Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
-        For Each f As Form In Application.OpenForms
+        For Each f In Application.OpenForms.Cast(Of Form).Reverse() ' the last opened first: a message over a window
             If f.Modal AndAlso f.Visible Then
                 ' Left open a moment, as a user would, so that it draws (a preview renders its pages).
                 If f IsNot Seen Then Seen = f : Ticks = 0
@@ -34,7 +34,9 @@ Public Module Ui
                 If Ticks < 10 Then Exit For
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Dialogs.Add(f.Text & ": " & If(field Is Nothing, "", CStr(field.GetValue(f))))
-                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+                ' A preview window is closed as a user closes it (its Closing lets go of its pages).
+                If TypeOf f Is PrintPreviewDialog Then f.Close() Else f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+                Seen = Nothing ' the same dialog opened again is left open again
                 Exit For
             End If
         Next
