@@ -70,8 +70,9 @@ Public Class historique
         ' mis 2 fois ici pour avoir la 2eme fois les ID automatique de la base (il y a des times qui changent par rapport Ã  la grille, je sais pas pourquoi 
         Try
             ' Enregistrement de la dataset dans la database
-            ' Mono's Validate does nothing: the cell being edited is committed here.
-            Me.DataGridView1.EndEdit()
+            ' Mono's Validate does nothing: the cell being edited is committed here. A text it
+            ' refuses (already said) is dropped, or the reload below would refuse it again.
+            If Not Me.DataGridView1.EndEdit() Then Me.DataGridView1.CancelEdit()
             Me.Validate()
             Me.HistoriqueBindingSource.EndEdit()
             Me.HistoriqueTableAdapter.Update(Me.HistoriqueDataSet.Historique)
@@ -451,6 +452,17 @@ Public Class historique
 
         End If
 
+    End Sub
+
+    ' Mono's grid parses the typed text into the Date column before CellValidating, and a text
+    ' that is no date ends here instead; the user stays in the cell.
+    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        If e.ColumnIndex = 1 Then MsgBox("Date non valide")
+    End Sub
+
+    ' Mono's grid reads an emptied date as 01/01/0001: it stays empty, as CellValidating accepts.
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        If e.ColumnIndex = 1 AndAlso Date.MinValue.Equals(DataGridView1.Item(1, e.RowIndex).Value) Then DataGridView1.Item(1, e.RowIndex).Value = DBNull.Value
     End Sub
 
     Private Sub DataGridView1_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowLeave

@@ -57,11 +57,28 @@ Public Class HistoriqueTests
         Dim h = Fenetre(1)
         h.BindingNavigatorAddNewItem.PerformClick()
         Assert.AreEqual(1, h.DataGridView1.CurrentCell.RowIndex)
+        h.DataGridView1.CurrentCell = h.DataGridView1.Item(1, 1)
+        h.DataGridView1.BeginEdit(False)
+        h.DataGridView1.EditingControl.Text = "31/31/2026"
+        h.DataGridView1.CurrentCell = h.DataGridView1.Item(2, 1)
+        StringAssert.EndsWith(": Date non valide", Ui.Dialogs.Single())
+        Assert.AreEqual(1, h.DataGridView1.CurrentCell.ColumnIndex, "kept in the date")
+        h.DataGridView1.EditingControl.Text = ""
+        h.DataGridView1.CurrentCell = h.DataGridView1.Item(2, 1)
+        Assert.AreEqual(DBNull.Value, h.DataGridView1.Item(1, 1).Value, "an empty date stays empty")
+        h.DataGridView1.CurrentCell = h.DataGridView1.Item(1, 1)
+        h.DataGridView1.BeginEdit(False)
+        h.DataGridView1.EditingControl.Text = "20/11/2026"
         h.DataGridView1.CurrentCell = h.DataGridView1.Item(2, 1)
         h.DataGridView1.BeginEdit(False)
         h.DataGridView1.EditingControl.Text = "99,00"
         h.EnregistrerToolStripButton.PerformClick()
-        Assert.AreEqual("2 99,00", h.DataGridView1.Item(0, 1).Value & " " & h.DataGridView1.Item(2, 1).Value)
+        Assert.AreEqual("2 20/11/2026 99,00", h.DataGridView1.Item(0, 1).Value & " " & h.DataGridView1.Item(1, 1).FormattedValue & " " & h.DataGridView1.Item(2, 1).Value)
+        h.DataGridView1.CurrentCell = h.DataGridView1.Item(1, 1)
+        h.DataGridView1.BeginEdit(False)
+        h.DataGridView1.EditingControl.Text = "31/31/2026"
+        h.Close()
+        Assert.AreEqual(2, Ui.Dialogs.Count, "closing says it once")
     End Sub
 
     ' Each stand-in says on standard output where it wrote the sheet.
