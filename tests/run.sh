@@ -7,7 +7,8 @@ dotnet build tests/Tests.vbproj -nologo -v q > /tmp/build.log 2>&1 || { grep -E 
 bin=tests/bin/Debug/net48
 if [ -z "$DISPLAY" ]; then
   n=97; while [ -e /tmp/.X$n-lock ]; do n=$((n+1)); done
-  Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 & xvfb=$!
+  # -noreset: each test is the only client, and one that connects while the server resets is refused.
+  Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp -noreset >/dev/null 2>&1 & xvfb=$!
   export DISPLAY=:$n; sleep 1
 fi
 export MONO_IOMAP=all PATH="$PWD/stubs:$PATH"
