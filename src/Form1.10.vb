@@ -327,7 +327,7 @@ Partial Public Class Form1
             PrintEnveloppePaysage.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies2.Value)
             PrintEnveloppePaysage.DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
             PrintEnveloppePaysage.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
-            ' A preview leaves its own controller on the document (Mono): print to the printer.
+            ' A preview leaves its own controller on the document (Mono): this window draws through its own.
             PrintEnveloppePaysage.PrintController = New StandardPrintController
             PrintPreviewDialog1.ShowDialog()
 
@@ -348,7 +348,7 @@ Partial Public Class Form1
             PrintEnveloppePortrait.DefaultPageSettings.PrinterResolution = New System.Drawing.Printing.PrinterResolution
             PrintEnveloppePortrait.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
             PrintEnveloppePortrait.DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies2.Value)
-            ' A preview leaves its own controller on the document (Mono): print to the printer.
+            ' A preview leaves its own controller on the document (Mono): this window draws through its own.
             PrintEnveloppePortrait.PrintController = New StandardPrintController
             PrintPreviewDialog1.ShowDialog()
         End If

@@ -211,7 +211,7 @@ Partial Public Class Form1
                 .DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
 
 
-                ' A preview leaves its own controller on the document (Mono): print to the printer.
+                ' A preview leaves its own controller on the document (Mono): this window draws through its own.
                 .PrintController = New StandardPrintController
                 PrintPreviewDialog1.ShowDialog()
             End With
@@ -240,7 +240,7 @@ Partial Public Class Form1
                 .DefaultPageSettings.PrinterSettings.Copies = Convert.ToInt16(CBNbCopies.Value)
                 .DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
 
-                ' A preview leaves its own controller on the document (Mono): print to the printer.
+                ' A preview leaves its own controller on the document (Mono): this window draws through its own.
                 .PrintController = New StandardPrintController
                 PrintPreviewDialog1.ShowDialog()
             End With
