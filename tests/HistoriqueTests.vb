@@ -53,30 +53,29 @@ Public Class HistoriqueTests
         Assert.AreEqual(0, Fenetre(0).DataGridView1.RowCount)
     End Sub
 
+    ' The new row's cell in column c, edited as a user types in it.
+    Private Sub Tape(h As historique, c As Integer, texte As String)
+        h.DataGridView1.CurrentCell = h.DataGridView1.Item(c, 1)
+        h.DataGridView1.BeginEdit(False)
+        h.DataGridView1.EditingControl.Text = texte
+    End Sub
+
     <Test> Public Sub AddedRowIsSavedWithItsId()
         Dim h = Fenetre(1)
         h.BindingNavigatorAddNewItem.PerformClick()
         Assert.AreEqual(1, h.DataGridView1.CurrentCell.RowIndex)
-        h.DataGridView1.CurrentCell = h.DataGridView1.Item(1, 1)
-        h.DataGridView1.BeginEdit(False)
-        h.DataGridView1.EditingControl.Text = "31/31/2026"
+        Tape(h, 1, "31/31/2026")
         h.DataGridView1.CurrentCell = h.DataGridView1.Item(2, 1)
         StringAssert.EndsWith(": Date non valide", Ui.Dialogs.Single())
         Assert.AreEqual(1, h.DataGridView1.CurrentCell.ColumnIndex, "kept in the date")
         h.DataGridView1.EditingControl.Text = ""
         h.DataGridView1.CurrentCell = h.DataGridView1.Item(2, 1)
         Assert.AreEqual(DBNull.Value, h.DataGridView1.Item(1, 1).Value, "an empty date stays empty")
-        h.DataGridView1.CurrentCell = h.DataGridView1.Item(1, 1)
-        h.DataGridView1.BeginEdit(False)
-        h.DataGridView1.EditingControl.Text = "20/11/2026"
-        h.DataGridView1.CurrentCell = h.DataGridView1.Item(2, 1)
-        h.DataGridView1.BeginEdit(False)
-        h.DataGridView1.EditingControl.Text = "99,00"
+        Tape(h, 1, "20/11/2026")
+        Tape(h, 2, "99,00")
         h.EnregistrerToolStripButton.PerformClick()
         Assert.AreEqual("2 20/11/2026 99,00", h.DataGridView1.Item(0, 1).Value & " " & h.DataGridView1.Item(1, 1).FormattedValue & " " & h.DataGridView1.Item(2, 1).Value)
-        h.DataGridView1.CurrentCell = h.DataGridView1.Item(1, 1)
-        h.DataGridView1.BeginEdit(False)
-        h.DataGridView1.EditingControl.Text = "31/31/2026"
+        Tape(h, 1, "31/31/2026")
         h.Close()
         Assert.AreEqual(2, Ui.Dialogs.Count, "closing says it once")
     End Sub
