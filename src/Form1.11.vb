@@ -270,6 +270,8 @@ Partial Public Class Form1
                 Try
                     Dim op As String
                     op = ShellExecute(0, "Open", lien, "", "", SW_SHOWNORMAL)
+                    ' ShellExecute reports a failure by a value of 32 or less, not by an exception.
+                    If Val(op) <= 32 Then Throw New Exception(op)
                 Catch ex4 As Exception
 
                     If LCase(lien).Contains("paypal") Then
@@ -294,7 +296,8 @@ Partial Public Class Form1
         Dim TestValeurNull As String
 
         GetDefaultBrowserPath = ""
-        s_os = getOSPlatForm2()
+        ' The platform comes with its bitness, as "Seven-64": only the name before "-" is matched.
+        s_os = Split(getOSPlatForm2(), "-")(0)
         Select Case s_os
             Case "Vista", "Seven"
                 Try
@@ -620,8 +623,11 @@ Partial Public Class Form1
         objMyCmd.Parameters.AddWithValue("@DateC", CStr(DateChèque))
         objMyCmd.Parameters.AddWithValue("@Destinataire", If(strBeneficiaire, ""))
         objMyCmd.Parameters.AddWithValue("@Commentaire", If(strMemo, ""))
-        objMyCmd.ExecuteNonQuery()
-        objMyConn.Close()
+        Try
+            objMyCmd.ExecuteNonQuery()
+        Finally
+            objMyConn.Close()
+        End Try
 
     End Sub
 

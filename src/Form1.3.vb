@@ -135,6 +135,9 @@ Partial Public Class Form1
             Nombre = Nombre \ 1000
             If Nombre > 10 Then
                 Decompose(Nombre)
+                ' Cent and vingt take no "s" before mille: 200 000 gives "deux cent mille".
+                chaine = chaine.TrimEnd()
+                If chaine.EndsWith("cents") Or chaine.EndsWith("-vingts") Then chaine = chaine.Remove(chaine.Length - 1)
             Else
                 ' A multiplier of one is omitted, so 1000 gives "mille" and 2000 gives "deux
                 ' mille".

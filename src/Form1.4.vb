@@ -134,7 +134,7 @@ Partial Public Class Form1
         nbre = nbre.Replace(",00", "").Replace(".00", "")
         e.Graphics.DrawString(nbre, Me.FONTCHOISIE, Brushes.Black, CSng(x5 / 2.54 * 10 - marge_physique_gauche), CSng(y5 / 2.54 * 10 - marge_physique_haute - hsstb))
 
-        If Me.CheckBox1.Checked = True Then
+        If Me.CheckBox1.Checked = True AndAlso Me.PictureBox1.Image IsNot Nothing Then
             'Insertion du logo
             Dim largeurlogo As Single
             Dim hauteurlogo As Single
@@ -144,7 +144,6 @@ Partial Public Class Form1
             Dim ysortielogo As Single
             xsortielogo = reglages.LireReglageBanque(Banqueencours, "SG") + DECX + DECX_Laser + xdecallagepourcentrelalettredecheque
             ysortielogo = reglages.LireReglageBanque(Banqueencours, "SH") + DECY + DECY_LETTRE_CHEQUE
-            ' PictureBox1.Image must be set whenever CheckBox1 is checked, or img is Nothing here.
             Dim img As Bitmap = CType(Me.PictureBox1.Image, Bitmap)
             PictureBox2.Image = img.GetThumbnailImage(206, 135, Nothing, Nothing)
 

@@ -47,8 +47,8 @@ Partial Public Class Form1
         ' Or does not short-circuit, so the GetSetting lookup under AC + "A" runs even when AC is
         ' non-empty.
         If ((AC <> "") Or (GetSetting("AppCan", "pers", AC + "A", "0") <> "0")) Then
-            ' AR "12" and AC "34" store "12-34" under key "34".
-            SaveSetting("AppCan", "pers", AC, AR + "-" + AC)
+            ' AR "12" and AC "34" store "12-34" under key "34". An empty AC gives no key to store under.
+            If AC <> "" Then SaveSetting("AppCan", "pers", AC, AR + "-" + AC)
         End If
 
     End Sub

@@ -38,7 +38,12 @@ Partial Public Class Form1
             .InitialDirectory = repertoireimage
         End With
         If (Me.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-            imageLue = Bitmap.FromFile(OpenFileDialog1.FileName)
+            Try
+                imageLue = Bitmap.FromFile(OpenFileDialog1.FileName)
+            Catch ex As Exception
+                MsgBox("Impossible d'ouvrir le fichier, le format du fichier est incorrect", MsgBoxStyle.Critical, NOMPROGRAMME)
+                Exit Sub
+            End Try
             PictureBox1.Image = imageLue
             ' The file path is saved rather than the image, so the image must still be at that
             ' path when it is read back.
@@ -305,9 +310,9 @@ Partial Public Class Form1
         End If
         ' A point is turned into a comma, so the test below only ever sees a comma.
         If Asc(e.KeyChar) = 46 Then e.KeyChar = ","
-        ' The separator is refused in an empty box and when a comma is already present, so it can
-        ' never come first or appear twice.
-        If (Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 46) And ((CType(sender, TextBox).Text.IndexOf(",") > 0) Or CType(sender, TextBox).Text = "") Then
+        ' The separator is refused in an empty box and when a comma is already present, so it never
+        ' starts an empty box or appears twice.
+        If (Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 46) And ((CType(sender, TextBox).Text.IndexOf(",") > -1) Or CType(sender, TextBox).Text = "") Then
             e.Handled = True
         End If
     End Sub
@@ -580,7 +585,7 @@ Partial Public Class Form1
 
 
         '_______Photo___________
-        If CheckBox1.Checked = True Then
+        If CheckBox1.Checked = True AndAlso PictureBox1.Image IsNot Nothing Then
             memoryImage = PictureBox1.Image
 
             Dim donneesRappel As IntPtr
@@ -630,7 +635,7 @@ Partial Public Class Form1
 
     Private Sub ApercuPortrait_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.PrintDocumentPortrait.DefaultPageSettings.PaperSize = New PaperSize()
-        Me.PrintDocumentPaysage.DefaultPageSettings.PrinterResolution = New PrinterResolution()
+        Me.PrintDocumentPortrait.DefaultPageSettings.PrinterResolution = New PrinterResolution()
 
         PrintPreviewDialog1.Document = PrintDocumentPortrait
         Me.PrintDocumentPortrait.DefaultPageSettings.PaperSize.Height = 696
@@ -645,7 +650,7 @@ Partial Public Class Form1
         PrintPreviewDialog1.Height = Me.Width
         PrintPreviewDialog1.Width = Me.Height
 
-        Me.PrintDocumentPaysage.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
+        Me.PrintDocumentPortrait.DefaultPageSettings.PrinterResolution.Kind = QUALITE_IMPRESSION
 
         'aperçu
         PrintPreviewDialog1.ShowDialog()

@@ -214,7 +214,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Removes every slot holding valeur from a numbered list stored as prefixe + Str(n) under
     ''' EntreeReg/Cle. Later slots move up one to close each gap, and prefixe + "Last" is cleared
-    ''' when it equals valeur. Only slots 1 to 30 are examined.
+    ''' when it equals valeur. Slots 1 to 100 are examined, the longest list's.
     ''' </summary>
     Sub supprimer_reg(ByVal valeur As String, ByVal EntreeReg As String, ByVal Cle As String, Optional ByVal prefixe As String = "")
         '11-01-2009
@@ -226,8 +226,8 @@ Partial Public Class Form1
         Dim pos_dernier As Short = 0
 
         'solution efficace :
-        For pos1 = 30 To 1 Step -1
-            ' The highest non-empty slot bounds the shifting below. If all 30 are empty,
+        For pos1 = 100 To 1 Step -1
+            ' The highest non-empty slot bounds the shifting below. If all 100 are empty,
             ' pos_dernier stays 0 and nothing is deleted.
             If GetSetting(EntreeReg, Cle, prefixe + Str(pos1), "") <> "" Then
                 pos_dernier = pos1
@@ -320,8 +320,8 @@ Partial Public Class Form1
         ' left out of the link.
         If Trim(Len(strCC)) Then strTemplate = strTemplate & "&CC=" & strCC
         If Trim(Len(strBCC)) Then strTemplate = strTemplate & "&BCC=" & strBCC
-        If Trim(Len(strSubject)) Then strTemplate = strTemplate & "&Subject=" & strSubject
-        If Trim(Len(strBodyText)) Then strTemplate = strTemplate & "&Body=" & strBodyText
+        If Trim(Len(strSubject)) Then strTemplate = strTemplate & "&Subject=" & Uri.EscapeDataString(strSubject)
+        If Trim(Len(strBodyText)) Then strTemplate = strTemplate & "&Body=" & Uri.EscapeDataString(strBodyText)
 
         If Len(strTemplate) Then
             ' Every part starts with "&", and the first one is turned into "?". Example: CC "a"

@@ -125,7 +125,7 @@ Partial Public Class Form1
             e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - dpi)
         End If
 
-        If CheckBox7.Checked Then
+        If CheckBox7.Checked AndAlso PictureBox4.Image IsNot Nothing Then
             Dim X1 As Single, Y1 As Single
             Dim scalecheck As Single
             Dim bmpLog As Bitmap
@@ -136,8 +136,6 @@ Partial Public Class Form1
             X = Val(GetSetting("AppCan", "ReglDos", "sig", "136"))
             Y = Val(GetSetting("AppCan", "ReglDos", "sih", "20"))
 
-            ' PictureBox4 must hold a Bitmap whenever CheckBox7 is checked; an empty box stops the
-            ' page with an exception.
             bmpLog = CType(PictureBox4.Image, Bitmap)
             ' The 206 x 135 thumbnail is only for display and ignores the image's aspect ratio.
             ' The full bitmap is what gets printed.
@@ -453,7 +451,7 @@ Partial Public Class Form1
             e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
         End If
 
-        If CheckBox7.Checked Then
+        If CheckBox7.Checked AndAlso PictureBox4.Image IsNot Nothing Then
             Dim X1 As Single, Y1 As Single
             Dim scalecheck As Single
             Dim bmpLog As Bitmap

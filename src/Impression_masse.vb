@@ -100,12 +100,13 @@ Public Class Impression_masse
             End If
             SOMMELETTRE = Form1.convertionChiffreEnLettre(SOMME)
 
-            ' Each cheque is a separate print job. An exception stops the rest of the batch;
-            ' cheques already printed stay logged.
+            ' Each cheque is a separate print job. An exception stops the rest of the batch, and says
+            ' from which cheque on nothing was printed; cheques already printed stay logged.
             Try
                 'Si tout est OK pour les cheques en rafale, on passe à l'impression
                 Imprimer_Cheque_masse()
             Catch ex As Exception
+                MsgBox("Impression interrompue à partir du chèque n°" & Str(i + 1) & " : " & ex.Message, MsgBoxStyle.Critical, Form1.NOMPROGRAMME)
                 Exit Sub
             End Try
             ' History errors are ignored so that logging cannot stop the batch.
@@ -366,7 +367,7 @@ Public Class Impression_masse
         e.Graphics.DrawString(SOMMETEXTE, mCurrentFont, System.Drawing.Brushes.Black, ((SCG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((SCH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
 
         'signature
-        If CheckBox1.Checked = True Then
+        If CheckBox1.Checked = True AndAlso Form1.PictureBox1.Image IsNot Nothing Then
             SG = reglages.LireReglageBanque(index_banque, "SG")
             SH = reglages.LireReglageBanque(index_banque, "SH")
             Dim NewWidth As Single
@@ -521,6 +522,7 @@ Public Class Impression_masse
             Loop
             Filereader.Close()
         Catch ex As Exception
+            Filereader.Close()
             MsgBox("Impossible d'ouvrir le fichier, le format du fichier est incorrect", MsgBoxStyle.Critical, Form1.NOMPROGRAMME)
             ControleFichier = False
         End Try
@@ -647,7 +649,7 @@ Public Class Impression_masse
         SOMMETEXTE = SOMMETEXTE.Replace(Form1.SYMBOLEMONNAIE, " " & Form1.SYMBOLEMONNAIE)
         e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (LCH - SCH) / 2.54 * 10 - Me.marge_physique_gauche, SCG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
         'signature
-        If CheckBox1.Checked = True Then
+        If CheckBox1.Checked = True AndAlso Form1.PictureBox1.Image IsNot Nothing Then
             'Example pour placer votre signature en orientation logiquement verticale.
             SG = reglages.LireReglageBanque(index_banque, "SG") + Form1.DECX
             SH = reglages.LireReglageBanque(index_banque, "SH") + Form1.DECY + Form1.DECY_Laser

@@ -50,8 +50,8 @@ Public Class historique
                     Me.Validate()
                     Me.HistoriqueBindingSource.EndEdit()
                     Me.HistoriqueTableAdapter.Update(Me.HistoriqueDataSet.Historique)
-                Catch
-                    'Ignorer l'erreur
+                Catch ex As Exception
+                    MsgBox("Impossible d'enregistrer : " & ex.Message)
                 End Try
             End If
         Else
@@ -64,7 +64,8 @@ Public Class historique
     ''' Validate commits the cell being edited and EndEdit commits the pending row. Both must run
     ''' before Update, or the last change is not written. The Fill afterwards reloads the table so
     ''' rows carry the Ids the database assigned. ClearBeforeFill is True, so the reload replaces
-    ''' rows rather than appending them. Failures at either step are ignored.
+    ''' rows rather than appending them. A failed save is shown and the reload skipped, so the edits
+    ''' stay in the grid; a failed reload is ignored.
     ''' </summary>
     Private Sub EnregistrerEnregistrement()
         ' mis 2 fois ici pour avoir la 2eme fois les ID automatique de la base (il y a des times qui changent par rapport Ã  la grille, je sais pas pourquoi 
@@ -79,7 +80,8 @@ Public Class historique
 
 
         Catch ex As Exception
-            ' ignorer l'erreur (car Ã  ce stade c'est normal : impression normale)
+            MsgBox("Impossible d'enregistrer : " & ex.Message)
+            Exit Sub
         End Try
 
         ' Si n'est pas placé ici toute les fenetres ouvertes par ex Ã  coté de   cette zone (avant ou apres) efface ces additions avec les nouveaux ID !!

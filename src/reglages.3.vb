@@ -564,8 +564,8 @@ Partial Public Class reglages
 
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
             cpt = 0
+            Dim strm As System.IO.StreamReader = Nothing
             Try
-                Dim strm As System.IO.StreamReader
                 strm = System.IO.File.OpenText(ofd.FileName)
                 ' The first line of a .sav file is the bank's index in ComboBanque. Val reads it
                 ' leniently: text that is not a number gives 0 and selects the first bank.
@@ -593,6 +593,7 @@ Partial Public Class reglages
             Catch ex As Exception
                 ' Every failure ends here, whether the file can't be opened, the index is bad or a
                 ' value doesn't fit a field. Pairs stored before the failure stay stored.
+                If strm IsNot Nothing Then strm.Close()
                 MsgBox("Impossible d'ouvrir le fichier, le format du fichier est incorrect")
             End Try
 

@@ -4,6 +4,11 @@ Public Class ChequeTests
         Dim f = Ui.Main()
         StringAssert.EndsWith("Version d'évaluation - 10 essais restants", f.Text)
         Assert.AreEqual(1, f.STATUTLICENCE)
+        ' Closed with no activation code typed: nothing is stored, whatever the key "A" holds.
+        SaveSetting("AppCan", "pers", "A", "1")
+        Ui.Answers.Enqueue(DialogResult.Yes)
+        f.Close()
+        Assert.IsTrue(f.IsDisposed)
     End Sub
 
     <Test> Public Sub AmountsInWords()
@@ -21,6 +26,13 @@ Public Class ChequeTests
         f.ComboOrdre.Text = "Jean Tremblay"
         f.ComboMemo.Text = "Loyer janvier"
         If horizontal Then f.RadioButtonHoriz.Checked = True Else f.RadioButtonVert.Checked = True
+        ' A file that is no image, then the signature ticked with none loaded: the cheque prints without.
+        Dim texte = IO.Path.GetTempFileName()
+        Ui.Choisir(f.OpenFileDialog1, texte)
+        f.Charger.PerformClick()
+        IO.File.Delete(texte)
+        StringAssert.EndsWith("le format du fichier est incorrect", Ui.Dialogs.Single())
+        f.CheckBox1.Checked = True
         Dim pages = 0
         AddHandler f.PrintDocumentPaysage.PrintPage, Sub() pages += 1
         AddHandler f.PrintDocumentPortrait.PrintPage, Sub() pages += 1

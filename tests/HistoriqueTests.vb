@@ -78,6 +78,15 @@ Public Class HistoriqueTests
         Tape(h, 1, "31/31/2026")
         h.Close()
         Assert.AreEqual(2, Ui.Dialogs.Count, "closing says it once")
+        ' A save the database refuses (the row purged meanwhile) says so and keeps the edit.
+        h = Fenetre(0)
+        Dim a As New historiqueDataSetTableAdapters.HistoriqueTableAdapter
+        a.Connection.ConnectionString = CHEQUE_EXPRESS.My.MyProject.Forms.Form1.CNXSTRING
+        a.DeleteHistorique()
+        Tape(h, 2, "88,00")
+        h.EnregistrerToolStripButton.PerformClick()
+        StringAssert.Contains("Impossible d'enregistrer", Ui.Dialogs.Last())
+        Assert.AreEqual("88,00", h.DataGridView1.Item(2, 1).Value)
     End Sub
 
     ' Each stand-in says on standard output where it wrote the sheet.

@@ -49,7 +49,9 @@ Public Class MainWindowTests
         f.ComboDest3.Focus()
         Ui.Pump(200)
         Assert.AreEqual("Marie Curie", GetSetting("AppCan", "PersoEnv", "dest2 1"))
-        ' Next launch: the list holds it, and Delete removes it once confirmed.
+        ' Next launch: the list holds it, and Delete removes it once confirmed; so does the order list
+        ' an order past its 30th slot.
+        SaveSetting("AppCan", "nor", Str(40), "Jean Tremblay")
         Dim g As New Form1
         g.Show()
         g.ComboDest2.SelectedItem = "Marie Curie"
@@ -57,6 +59,10 @@ Public Class MainWindowTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g.ComboDest2, {New KeyEventArgs(Keys.Delete)})
         Assert.AreEqual("", GetSetting("AppCan", "PersoEnv", "dest2 1"))
         Assert.IsFalse(g.ComboDest2.Items.Contains("Marie Curie"))
+        g.ComboOrdre.SelectedItem = "Jean Tremblay"
+        Ui.Answers.Enqueue(DialogResult.Yes)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g.ComboOrdre, {New KeyEventArgs(Keys.Delete)})
+        Assert.AreEqual("", GetSetting("AppCan", "nor", Str(40)))
     End Sub
 
     <Test> Public Sub CustomPagePrintsFieldsAndLogo()

@@ -3,14 +3,6 @@ Imports System.IO
 ' Batch printing (Impression_masse), the trial, the order dialog (CommanderPro) and activation (deve).
 Public Class MasseLicenceTests
 
-    ' Answers the window's file dialog with this name, as a user types it and clicks Open.
-    Private Shared Sub Choisir(d As FileDialog, nom As String)
-        Dim f = CType(GetType(CommonDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), Form)
-        AddHandler f.VisibleChanged, Sub()
-                                         If f.Visible Then f.ActiveControl.Text = nom : CType(f.AcceptButton, Button).PerformClick()
-                                     End Sub
-    End Sub
-
     Private Shared Function Masse() As Impression_masse
         Ui.Main()
         Dim m = CHEQUE_EXPRESS.My.MyProject.Forms.Impression_masse
@@ -21,7 +13,7 @@ Public Class MasseLicenceTests
 
     <Test> Public Sub LotImprimeChaqueChequeEtLeNote()
         Dim m = Masse()
-        Choisir(m.OpenFileDialog1, "Exemple.lot") ' the sample, in the folder the dialog starts in
+        Ui.Choisir(m.OpenFileDialog1, "Exemple.lot") ' the sample, in the folder the dialog starts in
         m.Charger.PerformClick()
         Assert.AreEqual("3", Trim(m.LabelNb.Text))
         m.ComboLieu.Text = "Bureau"
@@ -44,7 +36,7 @@ Public Class MasseLicenceTests
         Dim lot = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".lot")
         File.WriteAllText(lot, "abc" & vbLf & "Jean Tremblay" & vbLf & vbLf & "25" & vbLf)
         Dim m = Masse()
-        Choisir(m.OpenFileDialog1, lot)
+        Ui.Choisir(m.OpenFileDialog1, lot)
         m.Charger.PerformClick()
         m.Button4.PerformClick()
         File.Delete(lot)

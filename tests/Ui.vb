@@ -42,6 +42,14 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Answers the window's file dialog with this name, as a user types it and clicks Open.</summary>
+    Public Sub Choisir(d As FileDialog, nom As String)
+        Dim f = CType(GetType(CommonDialog).GetField("form", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), Form)
+        AddHandler f.VisibleChanged, Sub()
+                                         If f.Visible Then f.ActiveControl.Text = nom : CType(f.AcceptButton, Button).PerformClick()
+                                     End Sub
+    End Sub
+
     ''' <summary>Lets the program run its events for ms milliseconds.</summary>
     Public Sub Pump(ms As Integer)
         Dim sw = Stopwatch.StartNew()
