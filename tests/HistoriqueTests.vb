@@ -53,7 +53,7 @@ Public Class HistoriqueTests
         Assert.AreEqual(0, Fenetre(0).DataGridView1.RowCount)
     End Sub
 
-    ' The new row's cell in column c, edited as a user types in it.
+    ' The second row's cell in column c, edited as a user types in it.
     Private Sub Tape(h As historique, c As Integer, texte As String)
         h.DataGridView1.CurrentCell = h.DataGridView1.Item(c, 1)
         h.DataGridView1.BeginEdit(False)

@@ -54,14 +54,15 @@ Public Class MainWindowTests
         SaveSetting("AppCan", "nor", Str(40), "Jean Tremblay")
         Dim g As New Form1
         g.Show()
-        g.ComboDest2.SelectedItem = "Marie Curie"
-        Ui.Answers.Enqueue(DialogResult.Yes)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g.ComboDest2, {New KeyEventArgs(Keys.Delete)})
+        Dim supprime = Sub(c As ComboBox, item As String)
+                           c.SelectedItem = item
+                           Ui.Answers.Enqueue(DialogResult.Yes)
+                           GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Delete)})
+                       End Sub
+        supprime(g.ComboDest2, "Marie Curie")
         Assert.AreEqual("", GetSetting("AppCan", "PersoEnv", "dest2 1"))
         Assert.IsFalse(g.ComboDest2.Items.Contains("Marie Curie"))
-        g.ComboOrdre.SelectedItem = "Jean Tremblay"
-        Ui.Answers.Enqueue(DialogResult.Yes)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g.ComboOrdre, {New KeyEventArgs(Keys.Delete)})
+        supprime(g.ComboOrdre, "Jean Tremblay")
         Assert.AreEqual("", GetSetting("AppCan", "nor", Str(40)))
     End Sub
 
