@@ -1,4 +1,0 @@
-Partial Class reglages
-    Inherits System.Windows.Forms.Form
-
-End Class
