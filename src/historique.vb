@@ -39,10 +39,9 @@ Public Class historique
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         Dim message As String
-        Dim nouvellesvaleurs As Boolean = True
 
         If Me.DataGridView1.RowCount > 0 Then
-            message = String.Format("Désirez-vous supprimer la ligne sélectionnée ?", "")
+            message = "Désirez-vous supprimer la ligne sélectionnée ?"
             If MessageBox.Show(message, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
                 Try
                     'Avec suppression totale
@@ -104,12 +103,11 @@ Public Class historique
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        Dim test As String
+        Dim reponse As DialogResult
         If Me.DataGridView1.RowCount > 0 Then
-            test = MessageBox.Show("Etes-vous sûr de vouloir effacer le tableau complet ?", "PURGER LE TABLEAU COMPLET", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, CType(0, MessageBoxOptions), False)
-            ' 7 is DialogResult.No, which is also the default button. With an empty grid the purge
-            ' runs without asking.
-            If test = 7 Then Exit Sub
+            reponse = MessageBox.Show("Etes-vous sûr de vouloir effacer le tableau complet ?", "PURGER LE TABLEAU COMPLET", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2, CType(0, MessageBoxOptions), False)
+            ' No is also the default button. With an empty grid the purge runs without asking.
+            If reponse = DialogResult.No Then Exit Sub
         End If
 
         Me.HistoriqueTableAdapter.DeleteHistorique()
@@ -121,34 +119,32 @@ Public Class historique
 
     End Sub
 
-    Private Sub import_excel()
-        Dim X1 As Excel.Application
-        Dim prop As Excel.Workbook
-        Dim finale As Excel.Worksheet
+    Private Sub export_excel()
+        Dim appExcel As Excel.Application
+        Dim classeur As Excel.Workbook
+        Dim feuille As Excel.Worksheet
         Dim i As Integer
         Dim j As Integer
         Dim ja As Integer
-        Dim z As Integer
         Dim valeur As String
         Dim colId As Integer
-        Dim xx As Object
 
         ' The thread stays en-US for the whole Excel session. Every exit path below sets it to
         ' fr-FR, whatever culture it had before.
         Thread.CurrentThread.CurrentCulture = CreateSpecificCulture("en-US")
 
         Try
-            X1 = New Excel.ApplicationClass
+            appExcel = New Excel.ApplicationClass
         Catch ex As Exception
             Thread.CurrentThread.CurrentCulture = CreateSpecificCulture("fr-FR")
             MsgBox("Cette fonction nécessite Excel." & vbCrLf & "Vérifiez que cette application est correctement installée.")
             Exit Sub
         End Try
         Try
-            X1.Visible = True
+            appExcel.Visible = True
             ' on ajoute une nouvelle feuille
-            prop = X1.Workbooks.Add
-            finale = CType(prop.ActiveSheet, Excel.Worksheet)
+            classeur = appExcel.Workbooks.Add
+            feuille = CType(classeur.ActiveSheet, Excel.Worksheet)
             'entetes
             ja = 0
 
@@ -156,14 +152,14 @@ Public Class historique
             ' sees, with position 0 left out.
             For i = 1 To DataGridView1.Columns.Count - 1
                 colId = OrdreChamp(i)
-                finale.Cells.Item(1, ja + 1).Value = Me.DataGridView1.Columns(colId).HeaderText
-                finale.Cells.Item(1, ja + 1).font.bold = True
+                feuille.Cells.Item(1, ja + 1).Value = Me.DataGridView1.Columns(colId).HeaderText
+                feuille.Cells.Item(1, ja + 1).font.bold = True
                 ja += 1
             Next
-            finale.Columns.AutoFit()
+            feuille.Columns.AutoFit()
 
             ' Enregistrements
-            finale.Rows(CObj(2), Type.Missing).select()
+            feuille.Rows(2, Type.Missing).select()
             For i = 0 To DataGridView1.Rows.Count - 1
                 ja = 0
                 For j = 1 To DataGridView1.Columns.Count - 1
@@ -186,17 +182,17 @@ Public Class historique
 
                     ' Excel cells are 1-based and row 1 holds the headers, so grid row 0 lands on
                     ' sheet row 2.
-                    finale.Cells.Item(i + 2, ja + 1).value = valeur
+                    feuille.Cells.Item(i + 2, ja + 1).value = valeur
                     ja += 1
                 Next
             Next
-            finale.Columns.AutoFit()
+            feuille.Columns.AutoFit()
 
 
-            X1.Visible = True
+            appExcel.Visible = True
             ' UserControl True leaves Excel running for the user once this method's references go
             ' away.
-            X1.UserControl = True
+            appExcel.UserControl = True
         Catch ex As Exception
         End Try
         Thread.CurrentThread.CurrentCulture = CreateSpecificCulture("fr-FR")
@@ -210,42 +206,39 @@ Public Class historique
     ''' </summary>
     Public Function OrdreChamp(ByVal numColonne As Integer) As Integer
         'Retourne le numéro de la colonne pointée
-        Dim chaine As Integer = 0
+        Dim colonne As Integer = 0
         For i = 1 To Me.DataGridView1.ColumnCount - 1
             If Me.DataGridView1.Columns(i).DisplayIndex = numColonne Then
-                chaine = i
+                colonne = i
                 Exit For
             End If
         Next
-        Return chaine
+        Return colonne
     End Function
 
-    Private Sub Import_OpenOffice()
-        Dim ExcelApp, objfeuilles, truc As Object
+    Private Sub Export_OpenOffice()
+        Dim documentCalc, bureau, gestionnaireServices As Object
         Dim i, j As Integer
         Dim ja As Integer
-        Dim NomDuChamp As String
-        Dim z As Integer
         Dim valeur As String
         Dim colID As Integer
         ' A bound of -1 gives a zero-length array, the empty property list passed to
         ' loadComponentFromURL.
         Dim m_args(-1) As Object
-        Dim SysType = "com.sun.star.ServiceManager", classname = "com.sun.star.frame.Desktop"
-        Dim SD As Char = ","
+        Dim classname = "com.sun.star.frame.Desktop"
         Try
-            truc = CreateObject("com.sun.star.ServiceManager")
-            objfeuilles = truc.createInstance(classname)
+            gestionnaireServices = CreateObject("com.sun.star.ServiceManager")
+            bureau = gestionnaireServices.createInstance(classname)
             ' private:factory/scalc with target _blank opens a new empty Calc document in its own
             ' frame.
-            ExcelApp = objfeuilles.loadComponentFromURL("private:factory/scalc", "_blank", 0, m_args)
+            documentCalc = bureau.loadComponentFromURL("private:factory/scalc", "_blank", 0, m_args)
 
         Catch ex As Exception
             MsgBox("Cette fonction nécessite OpenOffice Calc." & vbCrLf & "Vérifiez que cette application est correctement installée.")
             Exit Sub
         End Try
         Try
-            Dim sheet = ExcelApp.getsheets.getbyindex(0)
+            Dim sheet = documentCalc.getsheets.getbyindex(0)
 
             'entetes
             ja = 0
@@ -262,21 +255,21 @@ Public Class historique
                 ja = 0
                 For j = 1 To DataGridView1.Columns.Count - 1
                     colID = OrdreChamp(j)
-                    NomDuChamp = DataGridView1.Item(colID, i).Value.ToString
+                    valeur = DataGridView1.Item(colID, i).Value.ToString
                     If colID = 1 Then
                         Try
                             Dim momentADate As DateTime
-                            momentADate = Convert.ToDateTime(NomDuChamp)
-                            NomDuChamp = momentADate.ToString("dd/MM/yyyy")
+                            momentADate = Convert.ToDateTime(valeur)
+                            valeur = momentADate.ToString("dd/MM/yyyy")
                         Catch ex As Exception
-                            NomDuChamp = ""
+                            valeur = ""
                         End Try
 
                     End If
 
                     ' Calc positions are zero-based (column, row) with headers on row 0, so grid
                     ' row 0 lands on row 1.
-                    sheet.getCellByPosition(ja, i + 1).SetString(NomDuChamp)
+                    sheet.getCellByPosition(ja, i + 1).SetString(valeur)
                     ja += 1
 
                 Next
@@ -287,12 +280,12 @@ Public Class historique
     End Sub
     ''' <summary>
     ''' Excel is tried first. The OpenOffice service manager is tried only when creating Excel
-    ''' fails. The probe instance is not the one that gets filled, because import_excel creates its
+    ''' fails. The probe instance is not the one that gets filled, because export_excel creates its
     ''' own.
     ''' </summary>
     Private Sub ToolStripButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.ButtonClick
         Dim avecExcel As Boolean = False
-        Dim OOAL10N As Boolean = False
+        Dim avecOpenOffice As Boolean = False
 
         Thread.CurrentThread.CurrentCulture = CreateSpecificCulture("en-US")
         Try
@@ -300,14 +293,12 @@ Public Class historique
             avecExcel = True
         Catch ex As Exception
             'pas excel, (ou japon, arab : besoin de HKCU compatible driver)
-            Dim ExcelApp, toutlemonde, truc As Object
-            Dim m_args(-1) As Object
-            Dim SysType = "com.sun.star.ServiceManager", classname = "com.sun.star.frame.Desktop"
-            Dim SD As Char = ","
+            Dim bureau, gestionnaireServices As Object
+            Dim classname = "com.sun.star.frame.Desktop"
             Try
-                truc = CreateObject("com.sun.star.ServiceManager")
-                toutlemonde = truc.createInstance(classname)
-                OOAL10N = True
+                gestionnaireServices = CreateObject("com.sun.star.ServiceManager")
+                bureau = gestionnaireServices.createInstance(classname)
+                avecOpenOffice = True
             Catch exx As Exception
                 Thread.CurrentThread.CurrentCulture = CreateSpecificCulture("fr-FR")
                 MsgBox("Cette fonction nécessite excel ou OpenOffice Calc.")
@@ -316,9 +307,9 @@ Public Class historique
         End Try
 
         If avecExcel = True Then
-            import_excel()
-        ElseIf OOAL10N = True Then
-            Import_OpenOffice()
+            export_excel()
+        ElseIf avecOpenOffice = True Then
+            Export_OpenOffice()
 
         End If
 
@@ -326,11 +317,11 @@ Public Class historique
     End Sub
 
     Private Sub ExporterVersOpenOfficeCalcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExporterVersOpenOfficeCalcToolStripMenuItem.Click
-        Import_OpenOffice()
+        Export_OpenOffice()
     End Sub
 
     Private Sub ExporterVersExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExporterVersExcelToolStripMenuItem.Click
-        import_excel()
+        export_excel()
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
