@@ -168,8 +168,7 @@ Public Class Impression_masse
         Dim EXISTE As Boolean
         Dim I As Integer
         Dim gen(30) As String
-        Dim NumlastentreeNouvle As Integer
-        EXISTE = False
+        Dim emplacementLibre As Integer
         EXISTE = False
         I = 0
         Do
@@ -189,14 +188,14 @@ Public Class Impression_masse
             I = 1
             Do
                 If (GetSetting("AppCan", "nli", Str(I), "") = "") Then
-                    NumlastentreeNouvle = I
+                    emplacementLibre = I
                     Exit Do
                 End If
                 I = I + 1
             Loop While (I <= 30)
-            ' If slots 1 to 30 are all taken, NumlastentreeNouvle stays 0 and the memo goes into
+            ' If slots 1 to 30 are all taken, emplacementLibre stays 0 and the memo goes into
             ' slot " 0", replacing what was there.
-            SaveSetting("AppCan", "nli", Str(NumlastentreeNouvle), ComboLieu.Text)
+            SaveSetting("AppCan", "nli", Str(emplacementLibre), ComboLieu.Text)
             SaveSetting("AppCan", "nli", "Last", ComboLieu.Text)
         End If
         If Trim(ComboLieu.Text) <> "" Then
@@ -273,10 +272,7 @@ Public Class Impression_masse
         Dim LCH As Single
         Dim hWndDc As IntPtr
         Dim index_banque As Short
-        Dim mNewFont As Font
         Dim mCurrentFont As Font
-        Dim DATE1 As String
-        Dim MEMO1 As String
         Dim SOMMETEXTE As String
         Dim SEPARATEUR As String
 
@@ -316,8 +312,7 @@ Public Class Impression_masse
         e.Graphics.ReleaseHdc(hWndDc)
 
         'taille des polices et police utilisé pour l'écriture manuscrite sur les cheques
-        mNewFont = Form1.FONTCHOISIE
-        mCurrentFont = mNewFont
+        mCurrentFont = Form1.FONTCHOISIE
         ' 12.598425 hundredths of an inch is 3.2 mm. Every text is raised by it; the signature is
         ' not.
         Dim EspaceEntreLigne As Single
@@ -339,16 +334,14 @@ Public Class Impression_masse
         DAG = reglages.LireReglageBanque(index_banque, "DAG")
         DAH = reglages.LireReglageBanque(index_banque, "DAH")
 
-        DATE1 = DATECHEQUE
 
-        e.Graphics.DrawString(DATE1, mCurrentFont, System.Drawing.Brushes.Black, ((DAG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((DAH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(DATECHEQUE, mCurrentFont, System.Drawing.Brushes.Black, ((DAG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((DAH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
 
         'LIEU
         LG = reglages.LireReglageBanque(index_banque, "LG")
         LH = reglages.LireReglageBanque(index_banque, "LH")
-        MEMO1 = MEMO
 
-        e.Graphics.DrawString(MEMO1, mCurrentFont, System.Drawing.Brushes.Black, ((LG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((LH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(MEMO, mCurrentFont, System.Drawing.Brushes.Black, ((LG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((LH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
 
 
         'SOMME
@@ -373,7 +366,7 @@ Public Class Impression_masse
             Dim NewWidth As Single
             Dim monImage As Bitmap
             monImage = CType(Form1.PictureBox1.Image, Bitmap)
-            Dim NewHeight, NewWidth2 As Single
+            Dim NewHeight, EchelleSignature As Single
             Dim x, y As Single
             ' The signature is 70 hundredths of an inch high times the "siech" factor, and its
             ' width keeps the picture's ratio. A 400 by 200 picture at factor 1.5 gives 210 by
@@ -382,9 +375,9 @@ Public Class Impression_masse
             NewWidth = NewHeight * (Form1.PictureBox1.Image.Width / Form1.PictureBox1.Image.Height)
 
             Form1.PictureBox2.Image = monImage.GetThumbnailImage(206, 135, Nothing, Nothing)
-            NewWidth2 = GetSetting("AppCan", "gen", "siech", "1")
-            NewHeight = NewHeight * NewWidth2
-            NewWidth = NewWidth * NewWidth2
+            EchelleSignature = GetSetting("AppCan", "gen", "siech", "1")
+            NewHeight = NewHeight * EchelleSignature
+            NewWidth = NewWidth * EchelleSignature
 
             ' 1 pouce = 2,54 cm
             x = ((SG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche
@@ -567,13 +560,11 @@ Public Class Impression_masse
 
         Dim monImage As Bitmap
         Dim index_banque As Short
-        Dim LCH As Single
+        Dim HCH As Single
         Dim DG, DH, DAG, DAH, LG, LH, SL1G, SL1H, SCG, SCH, SG, SH, SL1L As Single
         Dim hWndDc As IntPtr
         Dim sformmat As StringFormat
-        Dim NewHeight, NewWidth, NewWidth2 As Single
-        Dim DATE1 As String
-        Dim MEMO1 As String
+        Dim NewHeight, NewWidth, EchelleSignature As Single
         Dim SOMMETEXTE As String
         Dim SEPARATEUR As String
 
@@ -581,17 +572,17 @@ Public Class Impression_masse
 
         '-------------------DIMENSESIONS DE L'IMPRIMANTE-------------------
 
-        LCH = reglages.LireReglageBanque(index_banque, "HCH")  ' Hauteur du chèque
+        HCH = reglages.LireReglageBanque(index_banque, "HCH")  ' Hauteur du chèque
 
 
-        ' LCH holds the cheque height here. The central laser offset is negative: a 170 mm height
+        ' The central laser offset is negative: a 170 mm height
         ' gives -20 mm in Y.
         If Form1.LASERCENTRAL = False Then
             Form1.DECX_Laser = 0
             Form1.DECY_Laser = 0
         Else
             Form1.DECX_Laser = 0
-            Form1.DECY_Laser = (210 - LCH) / -2
+            Form1.DECY_Laser = (210 - HCH) / -2
         End If
 
         'Obtention du poid physique des lettres
@@ -614,11 +605,11 @@ Public Class Impression_masse
         SL1H = reglages.LireReglageBanque(index_banque, "SL1H") + Form1.DECY + Form1.DECY_Laser
         SL1L = reglages.LireReglageBanque(index_banque, "SL1L")
         SOMMETEXTE = SOMMELETTRE
-        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (LCH - SL1H) / 2.54 * 10 - Me.marge_physique_gauche, SL1G / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - SL1H) / 2.54 * 10 - Me.marge_physique_gauche, SL1G / 2.54 * 10 - Me.marge_physique_haute, sformmat)
 
         DG = reglages.LireReglageBanque(index_banque, "DG") + Form1.DECX
         DH = reglages.LireReglageBanque(index_banque, "DH") + Form1.DECY + Form1.DECY_Laser
-        e.Graphics.DrawString(ORDRE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (LCH - DH) / 2.54 * 10 - Me.marge_physique_gauche, DG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(ORDRE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - DH) / 2.54 * 10 - Me.marge_physique_gauche, DG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
 
         'Endroit ou l'on devrez changer vos coordonées.
 
@@ -628,15 +619,13 @@ Public Class Impression_masse
         DAG = reglages.LireReglageBanque(index_banque, "DAG") + Form1.DECX
         DAH = reglages.LireReglageBanque(index_banque, "DAH") + Form1.DECY + Form1.DECY_Laser
 
-        DATE1 = DATECHEQUE
-        e.Graphics.DrawString(DATE1, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (LCH - DAH) / 2.54 * 10 - Me.marge_physique_gauche, DAG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(DATECHEQUE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - DAH) / 2.54 * 10 - Me.marge_physique_gauche, DAG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
 
         'LIEU
         LG = reglages.LireReglageBanque(index_banque, "LG") + Form1.DECX
         LH = reglages.LireReglageBanque(index_banque, "LH") + Form1.DECY + Form1.DECY_Laser
-        MEMO1 = MEMO
 
-        e.Graphics.DrawString(MEMO1, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (LCH - LH) / 2.54 * 10 - Me.marge_physique_gauche, LG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(MEMO, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - LH) / 2.54 * 10 - Me.marge_physique_gauche, LG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
 
         'SOMME
         SCG = reglages.LireReglageBanque(index_banque, "SCG") + Form1.DECX
@@ -647,7 +636,7 @@ Public Class Impression_masse
         SOMMETEXTE = SOMMETEXTE.Replace(",00", "").Replace(".00", "")
         'Ajoute un espace entre le signe monétaire et le nombre
         SOMMETEXTE = SOMMETEXTE.Replace(Form1.SYMBOLEMONNAIE, " " & Form1.SYMBOLEMONNAIE)
-        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (LCH - SCH) / 2.54 * 10 - Me.marge_physique_gauche, SCG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - SCH) / 2.54 * 10 - Me.marge_physique_gauche, SCG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
         'signature
         If CheckBox1.Checked = True AndAlso Form1.PictureBox1.Image IsNot Nothing Then
             'Example pour placer votre signature en orientation logiquement verticale.
@@ -655,13 +644,12 @@ Public Class Impression_masse
             SH = reglages.LireReglageBanque(index_banque, "SH") + Form1.DECY + Form1.DECY_Laser
             monImage = CType(Form1.PictureBox1.Image, Bitmap)
             Form1.PictureBox2.Image = monImage.GetThumbnailImage(monImage.Width, monImage.Height, Nothing, Nothing)
-            Form1.PictureBox2.Image = monImage.GetThumbnailImage(monImage.Width, monImage.Height, Nothing, Nothing)
 
             NewHeight = 70
             NewWidth = NewHeight * (Form1.PictureBox1.Image.Width / Form1.PictureBox1.Image.Height)
-            NewWidth2 = GetSetting("AppCan", "gen", "siech", "1")
-            NewHeight = NewHeight * NewWidth2
-            NewWidth = NewWidth * NewWidth2
+            EchelleSignature = GetSetting("AppCan", "gen", "siech", "1")
+            NewHeight = NewHeight * EchelleSignature
+            NewWidth = NewWidth * EchelleSignature
 
             '1 inch = 2,54 cm
             Dim destPoints() As Point
@@ -670,9 +658,9 @@ Public Class Impression_masse
             ' DrawImage with three points places the image's top-left, top-right and bottom-left
             ' corners. The width runs down the page and the height to the left, which turns the
             ' signature a quarter turn clockwise. Point takes integers, so positions are rounded.
-            point1 = New Point((LCH - SH) / 2.54 * 10 - Me.marge_physique_gauche, SG / 2.54 * 10 - Me.marge_physique_haute)
-            point2 = New Point((LCH - SH) / 2.54 * 10 - Me.marge_physique_gauche, SG / 2.54 * 10 - Me.marge_physique_haute + NewWidth)
-            point3 = New Point((LCH - SH) / 2.54 * 10 - Me.marge_physique_gauche - NewHeight, SG / 2.54 * 10 - Me.marge_physique_haute)
+            point1 = New Point((HCH - SH) / 2.54 * 10 - Me.marge_physique_gauche, SG / 2.54 * 10 - Me.marge_physique_haute)
+            point2 = New Point((HCH - SH) / 2.54 * 10 - Me.marge_physique_gauche, SG / 2.54 * 10 - Me.marge_physique_haute + NewWidth)
+            point3 = New Point((HCH - SH) / 2.54 * 10 - Me.marge_physique_gauche - NewHeight, SG / 2.54 * 10 - Me.marge_physique_haute)
             destPoints = New Point() {point1, point2, point3}
             e.Graphics.DrawImage(monImage, destPoints)
             Form1.PictureBox1.Image = Form1.PictureBox2.Image
@@ -690,7 +678,7 @@ Public Class Impression_masse
         PictureBoxHoriz.Visible = True
         PictureBoxVert.Visible = False
         SaveSetting("AppCan", "gen", "impv", "0")
-        Form1.IMPRESSIONVERTICALE = CShort("0")
+        Form1.IMPRESSIONVERTICALE = 0
         Form1.RadioButtonHoriz.Checked = True
         Form1.RadioButtonVert.Checked = False
     End Sub
@@ -704,7 +692,7 @@ Public Class Impression_masse
                 If GetSetting("AppCan", "gen", "LetCheq", "0") = "1" Then
                     ' Vertical printing and lettre-chèque exclude each other. The user either
                     ' drops the option, which clears its offsets, or stays horizontal.
-                    Message = String.Format("L'impression verticale ne peut pas s'appliquer pour les lettres-chèques. Voulez-vous annuler l'option lettre-chèque ?", "")
+                    Message = "L'impression verticale ne peut pas s'appliquer pour les lettres-chèques. Voulez-vous annuler l'option lettre-chèque ?"
                     If MessageBox.Show(Message, "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                         SaveSetting("AppCan", "gen", "LetCheq", "0")
                         Form1.DECX_LETTRE_CHEQUE = 0
@@ -723,7 +711,7 @@ Public Class Impression_masse
             PictureBoxHoriz.Visible = False
             PictureBoxVert.Visible = True
             SaveSetting("AppCan", "gen", "impv", "1")
-            Form1.IMPRESSIONVERTICALE = CShort("1")
+            Form1.IMPRESSIONVERTICALE = 1
             Form1.RadioButtonHoriz.Checked = False
             Form1.RadioButtonVert.Checked = True
         End If
@@ -735,7 +723,7 @@ Public Class Impression_masse
         reglages.ShowDialog()
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        System.Windows.Forms.Help.ShowHelp(CType(Me, System.Windows.Forms.Control), "aide-Chèque-Express.chm", HelpNavigator.Topic, "html/Impression_de_chèques_masse.htm")
+        System.Windows.Forms.Help.ShowHelp(Me, "aide-Chèque-Express.chm", HelpNavigator.Topic, "html/Impression_de_chèques_masse.htm")
 
     End Sub
     Private Sub ComboLieu_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ComboLieu.KeyDown
