@@ -470,7 +470,7 @@ Partial Public Class reglages
         ' If no bank is selected this is -1, and that is what gets written as the first line.
         Dim i As Integer = ComboBanque.SelectedIndex
         Dim strindex As String = Trim(i.ToString)
-        Dim strdlg, TheFile As String
+        Dim TheFile As String
 
 
         Dim objDialog As New SaveFileDialog
@@ -482,10 +482,8 @@ Partial Public Class reglages
 
             If (.ShowDialog() = DialogResult.OK) Then
 
-                strdlg = .FileName
-
                 ' Creation
-                TheFile = strdlg
+                TheFile = .FileName
                 Dim objWriter As System.IO.StreamWriter
                 ' CreateText replaces any existing file with the same name.
                 objWriter = System.IO.File.CreateText(TheFile)
@@ -548,7 +546,7 @@ Partial Public Class reglages
 
 
         Dim ofd As New OpenFileDialog
-        Dim cpt, i As Integer
+        Dim i As Integer
         Dim LineKey, LineVal, cle As String
 
         With ofd
@@ -563,7 +561,6 @@ Partial Public Class reglages
         End With
 
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
-            cpt = 0
             Dim strm As System.IO.StreamReader = Nothing
             Try
                 strm = System.IO.File.OpenText(ofd.FileName)
@@ -580,7 +577,6 @@ Partial Public Class reglages
                 ' line. Each pair is written straight to section "nsect" plus the index. Keys are
                 ' not checked, so any key in the file is stored.
                 While strm.Peek <> -1
-                    cpt = cpt + 1 'pas utilisé ici
                     LineKey = strm.ReadLine
                     LineVal = strm.ReadLine
                     SaveSetting("AppCan", "nsect" + cle, LineKey, LineVal)

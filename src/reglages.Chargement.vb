@@ -1,4 +1,3 @@
-Imports CHEQUE_EXPRESS.ncScannerIcr.Lib
 Imports System.Runtime.InteropServices
 Imports System.Data.SqlClient
 Imports System.Drawing.Printing
