@@ -227,9 +227,6 @@ Partial Public Class Form1
         NB_ESPACEMENT_DATE = Val(GetSetting("AppCan", "gen", "nbespDate", "0"))
 
         ' LECTURE DE LA DATE D'APP
-        Dim MaDate As Date
-        MaDate = DateTime.Now
-
         TextDate.Text = FormaterDate(FORMAT_DATE)
         TBDate.Text = FormaterDate(FORMAT_DATE)
 
@@ -530,13 +527,13 @@ Partial Public Class Form1
         IMPRESSION_ENVELOPPE_VERTICALE = GetSetting("AppCan", "genenv", "impEnvVERT", "1")
 
         ' CHARGEMENT DU LOGO
-        Dim PP As String
-        PP = GetSetting("AppCan", "PersoEnv", "piclogo", "")
+        Dim cheminLogoEnveloppe As String
+        cheminLogoEnveloppe = GetSetting("AppCan", "PersoEnv", "piclogo", "")
 
-        If PP <> "" Then
+        If cheminLogoEnveloppe <> "" Then
 
             Try
-                PictureBox5.Image = Bitmap.FromFile(PP)
+                PictureBox5.Image = Bitmap.FromFile(cheminLogoEnveloppe)
 
             Catch ex As Exception
 
@@ -575,14 +572,14 @@ Partial Public Class Form1
 
         End If
 
-        Dim PPP As String
-        Dim PPPP As String
+        Dim cheminLogo1 As String
+        Dim cheminLogo2 As String
 
-        PPP = GetSetting("AppCan", "pers", "piclogo1", "")
+        cheminLogo1 = GetSetting("AppCan", "pers", "piclogo1", "")
 
-        If PPP <> "" Then
+        If cheminLogo1 <> "" Then
             Try
-                PictureBox6.Image = Bitmap.FromFile(PPP)
+                PictureBox6.Image = Bitmap.FromFile(cheminLogo1)
 
             Catch ex As Exception
 
@@ -590,11 +587,11 @@ Partial Public Class Form1
 
         End If
 
-        PPPP = GetSetting("AppCan", "pers", "piclogo2", "")
+        cheminLogo2 = GetSetting("AppCan", "pers", "piclogo2", "")
 
-        If PPPP <> "" Then
+        If cheminLogo2 <> "" Then
             Try
-                PictureBox7.Image = Bitmap.FromFile(PPPP)
+                PictureBox7.Image = Bitmap.FromFile(cheminLogo2)
 
             Catch ex As Exception
 
@@ -641,19 +638,17 @@ Partial Public Class Form1
         ' jusqu'ici
 
         ' lecture de la font à utiliser
-        Dim Combofont As String
-        Dim FPar As TypeConverter
-        Dim unefont As Font
+        Dim policeEnregistree As String
+        Dim convertisseur As TypeConverter
 
         ' The font is stored as a FontConverter invariant string. When it is empty, cannot be
         ' converted or fails to parse, Arial 11 is used.
-        Combofont = GetSetting("AppCan", "font", "nom", "")
-        If Combofont <> "" Then
-            FPar = TypeDescriptor.GetConverter(GetType(Font))
+        policeEnregistree = GetSetting("AppCan", "font", "nom", "")
+        If policeEnregistree <> "" Then
+            convertisseur = TypeDescriptor.GetConverter(GetType(Font))
             Try
-                If FPar.CanConvertFrom(Combofont.GetType) Then
-                    unefont = FPar.ConvertFromInvariantString(Combofont)
-                    FONTCHOISIE = unefont
+                If convertisseur.CanConvertFrom(policeEnregistree.GetType) Then
+                    FONTCHOISIE = convertisseur.ConvertFromInvariantString(policeEnregistree)
                 Else
                     FONTCHOISIE = New Font("arial", 11)
 
@@ -694,7 +689,6 @@ Partial Public Class Form1
         'REPERTOIRE DONNEES HISTORIQUE
         Dim HistoriquePath As String
         Dim SystemPathhist As String
-        Dim MaCnxStringaCCess As String
 
         SystemPathhist = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
 
@@ -720,8 +714,7 @@ Partial Public Class Form1
         HistoriquePath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData)
         HistoriquePath = HistoriquePath & "\Cheque-Express-Canada\Data"
         ' The Jet 4.0 OLE DB provider is available only to 32-bit processes.
-        MaCnxStringaCCess = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + HistoriquePath + "\historique.mdb"
-        CNXSTRING = MaCnxStringaCCess
+        CNXSTRING = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + HistoriquePath + "\historique.mdb"
 
         ' The companion picture boxes take the sizes of the first boxes, which are fixed after the
         ' images above are loaded.

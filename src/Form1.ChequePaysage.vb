@@ -35,9 +35,7 @@ Partial Public Class Form1
             ' stays 0, the first line is only the markers, and the whole text goes to the second
             ' line.
             For j = 1 To MaxParcours
-                Dim myCaracter As String
-                myCaracter = Mid(chaine, j, 1)
-                If myCaracter = " " Then
+                If Mid(chaine, j, 1) = " " Then
                     k = j ' Je memorise à partir de quelle position faire la coupure
                 End If
             Next
@@ -87,8 +85,8 @@ Partial Public Class Form1
 
         ' Turns the printer's unprintable offset from device pixels into hundredths of an inch,
         ' the page unit the coordinates below are in. For example, 100 px at 600 dpi gives 16.67.
-        marge_physique_gauche = (CDbl(GetDeviceCaps(hdcST, PHYSICALOFFSETX)) / CDbl(dpiX)) * 100
-        marge_physique_haute = (CDbl(GetDeviceCaps(hdcST, PHYSICALOFFSETY)) / CDbl(dpiY)) * 100
+        marge_physique_gauche = (GetDeviceCaps(hdcST, PHYSICALOFFSETX) / dpiX) * 100
+        marge_physique_haute = (GetDeviceCaps(hdcST, PHYSICALOFFSETY) / dpiY) * 100
 
         e.Graphics.ReleaseHdc(hdcST)
 
@@ -136,8 +134,8 @@ Partial Public Class Form1
 
         If Me.CheckBox1.Checked = True AndAlso Me.PictureBox1.Image IsNot Nothing Then
             'Insertion du logo
-            Dim largeurlogo As Single
             Dim hauteurlogo As Single
+            Dim largeurlogo As Single
 
 
             Dim xsortielogo As Single
@@ -147,16 +145,15 @@ Partial Public Class Form1
             Dim img As Bitmap = CType(Me.PictureBox1.Image, Bitmap)
             PictureBox2.Image = img.GetThumbnailImage(206, 135, Nothing, Nothing)
 
-            largeurlogo = 70
-            ' The value named hauteurlogo is passed as DrawImage's width and largeurlogo as its
-            ' height, so the logo is 70 high and keeps its aspect ratio. For example, a 200x100
-            ' image gives 140 x 70.
-            hauteurlogo = largeurlogo * (PictureBox1.Image.Width / PictureBox1.Image.Height)
+            hauteurlogo = 70
+            ' The logo is 70 high and keeps its aspect ratio. For example, a 200x100 image gives
+            ' 140 x 70.
+            largeurlogo = hauteurlogo * (PictureBox1.Image.Width / PictureBox1.Image.Height)
 
             Dim reducteurdeformatimagedutraceur As Single = GetSetting("AppCan", "gen", "siech", "1")
 
-            largeurlogo = reducteurdeformatimagedutraceur * largeurlogo
             hauteurlogo = reducteurdeformatimagedutraceur * hauteurlogo
+            largeurlogo = reducteurdeformatimagedutraceur * largeurlogo
 
             Dim sortielogoX As Single
             Dim sortielogoY As Single
@@ -164,7 +161,7 @@ Partial Public Class Form1
             sortielogoX = CSng(xsortielogo / 2.54 * 10 - marge_physique_gauche)
             ' Unlike the text fields, hsstb is not subtracted from the logo's position.
             sortielogoY = CSng(ysortielogo / 2.54 * 10 - marge_physique_haute)
-            e.Graphics.DrawImage(img, sortielogoX, sortielogoY, hauteurlogo, largeurlogo)
+            e.Graphics.DrawImage(img, sortielogoX, sortielogoY, largeurlogo, hauteurlogo)
 
         End If
 

@@ -72,10 +72,10 @@ Partial Public Class Form1
             nbimp = nbimp + 1
             SaveSetting("AppCan", "nor", "nbi", nbimp.ToString())
             Dim cbanque As Short = CShort(Me.ComboBanque.SelectedIndex)
-            Dim trueHCH As Single
-            trueHCH = reglages.LireReglageBanque(cbanque, "HCH")
-            Dim trueLCH As Single
-            trueLCH = reglages.LireReglageBanque(cbanque, "LCH")
+            Dim hauteurCheque As Single
+            hauteurCheque = reglages.LireReglageBanque(cbanque, "HCH")
+            Dim largeurCheque As Single
+            largeurCheque = reglages.LireReglageBanque(cbanque, "LCH")
             If RadioButtonHoriz.Checked = True Then
                 Me.PrintDocumentPaysage.PrinterSettings.PrinterName = IMPRIMANTE
                 Me.PrintDocumentPaysage.DefaultPageSettings.PrinterResolution = New PrinterResolution
@@ -84,8 +84,8 @@ Partial Public Class Form1
                 ' Positive offsets make the page grow so the shifted text still fits, while
                 ' negative ones never shrink it below HCH. For example, HCH 80 with offsets
                 ' totalling 5 gives 85 * 3.98 = 338.3, stored as 338.
-                Me.PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = max(trueHCH, trueHCH + (DECY + DECY_Laser + DECY_LETTRE_CHEQUE)) * 3.98
-                Me.PrintDocumentPaysage.DefaultPageSettings.PaperSize.Width = max(trueLCH, trueLCH + (DECX + DECX_LETTRE_CHEQUE)) * 3.98
+                Me.PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = max(hauteurCheque, hauteurCheque + (DECY + DECY_Laser + DECY_LETTRE_CHEQUE)) * 3.98
+                Me.PrintDocumentPaysage.DefaultPageSettings.PaperSize.Width = max(largeurCheque, largeurCheque + (DECX + DECX_LETTRE_CHEQUE)) * 3.98
                 ' A preview leaves its own controller on the document (Mono): print to the printer.
                 Me.PrintDocumentPaysage.PrintController = New StandardPrintController
                 Me.PrintDocumentPaysage.Print()
@@ -319,11 +319,11 @@ Partial Public Class Form1
 
     Public Function convertionChiffreEnLettre(ByVal Chiffre As String) As String
         Dim cbanque As Short = CShort(Me.ComboBanque.SelectedIndex)
-        Dim Lpageint As Single = reglages.LireReglageBanque(cbanque, "SL1L")
+        Dim largeurLigne As Single = reglages.LireReglageBanque(cbanque, "SL1L")
         Dim ListNbCaractere As Integer
         Dim n As Double
         Dim Centime As String
-        Dim CentimeFormat As String
+        Dim EntierEnLettres As String
         Dim [Decimal] As Long
         Dim Entier As Long
         '
@@ -333,10 +333,10 @@ Partial Public Class Form1
 
         ' Initialise les variables
         Centime = "0"
-        CentimeFormat = ""
+        EntierEnLettres = ""
         ' Separators are removed, and a comma becomes a point because Val reads only the point. An
         ' empty box therefore gives 0, and the wording is built for zero.
-        n = CDbl(Val((Chiffre.Replace(",", ".").Replace(CStr(Chr(160)), "").Replace(SeparateurMille, ""))))
+        n = Val((Chiffre.Replace(",", ".").Replace(CStr(Chr(160)), "").Replace(SeparateurMille, "")))
         Entier = System.Math.Truncate(n)
         ' The cents come from the fractional part times 100, rounded by CLng. For example, 12.07
         ' gives Entier 12 and Decimal 7, which is then padded to "07".
@@ -344,18 +344,18 @@ Partial Public Class Form1
         ' Amounts 0 and 1 take the singular currency word, and everything from 2 up takes the
         ' plural.
         If Entier < 2 Then
-            CentimeFormat = NBLT(Entier) & " " & MONNAIESING
+            EntierEnLettres = NBLT(Entier) & " " & MONNAIESING
 
         Else
-            CentimeFormat = NBLT(Entier) & " " & MONNAIEPLUR
+            EntierEnLettres = NBLT(Entier) & " " & MONNAIEPLUR
 
         End If
 
         ' The filler length is 65% of the line width SL1L minus the words and 2, and it is never
         ' below 1. For example, SL1L 150 with 40 characters of words leaves 97 - 40 - 2 = 55
         ' fillers.
-        If Math.Truncate(0.65 * Lpageint) - CentimeFormat.Length - 2 > 0 Then
-            ListNbCaractere = CInt(Math.Truncate(0.65 * Lpageint) - CentimeFormat.Length - 2)
+        If Math.Truncate(0.65 * largeurLigne) - EntierEnLettres.Length - 2 > 0 Then
+            ListNbCaractere = CInt(Math.Truncate(0.65 * largeurLigne) - EntierEnLettres.Length - 2)
         Else
             ListNbCaractere = 1
         End If
@@ -369,7 +369,7 @@ Partial Public Class Form1
 
         ' Retourne le résultat
         Dim RetourLettrage As String
-        RetourLettrage = CentimeFormat & Centime
+        RetourLettrage = EntierEnLettres & Centime
 
         ' Replace makes a single pass, so three spaces become two rather than one.
         RetourLettrage = RetourLettrage.Replace("  ", " ")
@@ -384,7 +384,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click, Button22.Click
-        Dim aujourdhui As Date = Date.Now()
         ' Button7 dates the cheque, Button22 its back.
         If sender Is Button22 Then TBDate.Text = FormaterDate(FORMAT_DATE) Else TextDate.Text = FormaterDate(FORMAT_DATE)
     End Sub
@@ -449,8 +448,7 @@ Partial Public Class Form1
         ' The literal spaces in the pattern group the whole part in threes, and Trim drops the
         ' blanks left around it. The decimal mark follows the current culture. For example, 1234.5
         ' becomes "1 234,50" where the comma is the decimal mark.
-        Dim T As String = Trim(Chiffre.ToString("### ### ### ### ##0.00 "))
-        TextChiffre.Text = T
+        TextChiffre.Text = Trim(Chiffre.ToString("### ### ### ### ##0.00 "))
     End Sub
 
 
@@ -484,17 +482,17 @@ Partial Public Class Form1
         'd'abord les ajustements constants DEC
 
         Dim cbanque As Short = CShort(Me.ComboBanque.SelectedIndex)
-        Dim laper As Single
-        laper = reglages.LireReglageBanque(cbanque, "HCH")
+        Dim hauteurCheque As Single
+        hauteurCheque = reglages.LireReglageBanque(cbanque, "HCH")
         'decalage laser
         If LASERCENTRAL = False Then
             DECX_Laser = 0
             DECY_Laser = 0
         Else
             DECX_Laser = 0
-            ' This centres the cheque height within 210. For example, laper = 80 gives DECY_Laser
+            ' This centres the cheque height within 210. For example, hauteurCheque = 80 gives DECY_Laser
             ' = -65.
-            DECY_Laser = -(210 - laper) / 2
+            DECY_Laser = -(210 - hauteurCheque) / 2
         End If
         Dim hDC As IntPtr = e.Graphics.GetHdc()
         dpiX = GetDeviceCaps(hDC, LOGPIXELSX)
@@ -519,21 +517,20 @@ Partial Public Class Form1
         Dim L1 As Single
         L1 = reglages.LireReglageBanque(cbanque, "SL1L")
 
-        Dim Liac As String
-        Liac = formatte(TextBoxSommeChiffre.Text, TextChiffre.Text)
-        Dim y As String = Liac
+        Dim sommeEnLettres As String
+        sommeEnLettres = formatte(TextBoxSommeChiffre.Text, TextChiffre.Text)
         Dim x1 As Single
         Dim y1 As Single
         ' Portrait prints the landscape layout turned a quarter turn: the bank's distance from the
-        ' top, taken from the cheque height laper, becomes the page x, and the distance from the
+        ' top, taken from the cheque height hauteurCheque, becomes the page x, and the distance from the
         ' left becomes the page y. The text is then drawn with DirectionVertical to match.
-        x1 = laper - yh
+        x1 = hauteurCheque - yh
         y1 = xg
 
         ' x / 2.54 * 10 equals x * 100 / 25.4, so a setting of 50 becomes about 196.9 units. The
         ' physical margins, which are in hundredths of an inch, are subtracted because drawing
         ' starts at the printable corner, not the paper edge.
-        e.Graphics.DrawString(y, FONTCHOISIE, Brushes.Black, CSng(x1 / 2.54 * 10 - marge_physique_gauche), CSng(y1 / 2.54 * 10 - marge_physique_haute), sf)
+        e.Graphics.DrawString(sommeEnLettres, FONTCHOISIE, Brushes.Black, CSng(x1 / 2.54 * 10 - marge_physique_gauche), CSng(y1 / 2.54 * 10 - marge_physique_haute), sf)
 
         '_____________________Destinataire_____________________________________
 
@@ -543,7 +540,7 @@ Partial Public Class Form1
         yh1 = CShort(reglages.LireReglageBanque(cbanque, "DH") + DECY + DECY_Laser)
         Dim x2 As Single
         Dim y2 As Single
-        x2 = laper - yh1
+        x2 = hauteurCheque - yh1
         y2 = xg1
         e.Graphics.DrawString(ComboOrdre.Text, FONTCHOISIE, Brushes.Black, CSng(x2 / 2.54 * 10 - marge_physique_gauche), CSng(y2 / 2.54 * 10 - marge_physique_haute), sf)
 
@@ -553,7 +550,7 @@ Partial Public Class Form1
         Dim yh2 As Single = CShort(reglages.LireReglageBanque(cbanque, "DAH") + DECY + DECY_Laser)
         Dim x3 As Single
         Dim y3 As Single
-        x3 = laper - yh2
+        x3 = hauteurCheque - yh2
         y3 = xg2
         e.Graphics.DrawString(TextDate.Text, FONTCHOISIE, Brushes.Black, CSng(x3 / 2.54 * 10 - marge_physique_gauche), CSng(y3 / 2.54 * 10 - marge_physique_haute), sf)
 
@@ -562,7 +559,7 @@ Partial Public Class Form1
         Dim yh3 As Single = CShort(reglages.LireReglageBanque(cbanque, "LH") + DECY + DECY_Laser)
         Dim x4 As Single
         Dim y4 As Single
-        x4 = laper - yh3
+        x4 = hauteurCheque - yh3
         y4 = xg3
         e.Graphics.DrawString(ComboMemo.Text, FONTCHOISIE, Brushes.Black, CSng(x4 / 2.54 * 10 - marge_physique_gauche), CSng(y4 / 2.54 * 10 - marge_physique_haute), sf)
 
@@ -573,7 +570,7 @@ Partial Public Class Form1
         yh4 = CShort(reglages.LireReglageBanque(cbanque, "SCH") + DECY + DECY_Laser)
         Dim x5 As Single
         Dim y5 As Single
-        x5 = laper - yh4
+        x5 = hauteurCheque - yh4
         y5 = xg4
 
         Dim SeparateurMille As String = Mid(Format(1000, "0 000"), 2, 1)
@@ -600,7 +597,7 @@ Partial Public Class Form1
             yh5 = CShort(reglages.LireReglageBanque(cbanque, "SH") + DECY + DECY_Laser)
             Dim x11 As Single
             Dim y11 As Single
-            x11 = laper - yh5
+            x11 = hauteurCheque - yh5
             y11 = xg5
 
             Dim h As Single = 70
@@ -609,18 +606,17 @@ Partial Public Class Form1
             ' (default 1) scales both. For example, a 200x100 image with factor 1.5 gives h = 105
             ' and w = 210.
             w = h * (PictureBox1.Image.Width / PictureBox1.Image.Height)
-            Dim factree As Single = GetSetting("AppCan", "gen", "siech", "1")
-            h = h * factree
-            w = w * factree
+            Dim echelleSignature As Single = GetSetting("AppCan", "gen", "siech", "1")
+            h = h * echelleSignature
+            w = w * echelleSignature
             ' DrawImage with three points maps the image's upper-left, upper-right and lower-left
             ' corners. Pt2 lies w below Pt1 and Pt3 lies h to its left, so the signature is turned
             ' to follow the vertical text.
             Dim Pt1 As New Point(CInt(x11 / 2.54 * 10 - marge_physique_gauche), CInt(y11 / 2.54 * 10 - marge_physique_haute))
             Dim Pt2 As New Point(CInt(x11 / 2.54 * 10 - marge_physique_gauche), CInt(y11 / 2.54 * 10 - marge_physique_haute + w))
             Dim Pt3 As New Point(CInt(x11 / 2.54 * 10 - marge_physique_gauche - h), CInt(y11 / 2.54 * 10 - marge_physique_haute))
-            Dim tablicone() As Point = {Pt1, Pt2, Pt3}
-            Dim templice As Point() = tablicone
-            e.Graphics.DrawImage(memoryImage, templice)
+            Dim coins() As Point = {Pt1, Pt2, Pt3}
+            e.Graphics.DrawImage(memoryImage, coins)
 
             PictureBox1.Image = PictureBox2.Image
 

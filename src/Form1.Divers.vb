@@ -293,7 +293,7 @@ Partial Public Class Form1
         Dim s_os As String
         Dim DefBr As String
 
-        Dim TestValeurNull As String
+        Dim progId As String
 
         GetDefaultBrowserPath = ""
         ' The platform comes with its bitness, as "Seven-64": only the name before "-" is matched.
@@ -303,13 +303,13 @@ Partial Public Class Form1
                 Try
                     ' UserChoice holds the ProgId the user picked, and that ProgId's open command
                     ' contains the browser path.
-                    TestValeurNull = My.Computer.Registry.GetValue( _
+                    progId = My.Computer.Registry.GetValue( _
                                      "HKEY_CURRENT_USER\Software\Microsoft\Windows\Shell\Associations\UrlAssociations\http\UserChoice", _
                                       "Progid", Nothing)
 
-                    If Not TestValeurNull Is Nothing Then
+                    If Not progId Is Nothing Then
                         DefBr = My.Computer.Registry.GetValue( _
-                                     "HKEY_CLASSES_ROOT\" & TestValeurNull & "\shell\open\command", "", Nothing)
+                                     "HKEY_CLASSES_ROOT\" & progId & "\shell\open\command", "", Nothing)
                     End If
 
                     ' Le résultat est entre double-quote, il faut le nettoyer

@@ -14,7 +14,7 @@ Partial Public Class Form1
     Private Sub PrintDocumentDosDeCheque_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentDosdeChequePortrait.PrintPage
 
 
-        Dim dpi As Single
+        Dim decalageHaut As Single
 
 
 
@@ -28,12 +28,11 @@ Partial Public Class Form1
         ' The device context must be released before any drawing call on e.Graphics.
         e.Graphics.ReleaseHdc(hdc)
         ' Fixed upward shift in hundredths of an inch, applied to the text lines only and not to
-        ' the signature. Despite the name, it is not a resolution.
-        dpi = 12.598425197
+        ' the signature.
+        decalageHaut = 12.598425197
 
         If CheckBox2.Checked Then
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
@@ -43,86 +42,77 @@ Partial Public Class Form1
             ' than an error.
             X = Val(GetSetting("AppCan", "ReglDos", "ncg", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "nch", "20"))
-            X1 = 80
             ' The value is printed 42 mm to the right of its label, on the same line.
             X2 = X + 42
             Y2 = Y
             Text = LBNumCompte.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - decalageHaut)
             Textc = CBNumCompte.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox3.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "tg", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "th", "30"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBNomTitulaire.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - decalageHaut)
             Textc = CBNomTitulaire.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox4.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "dag", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "dah", "40"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBDate.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - decalageHaut)
             Textc = TBDate.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox5.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "c1g", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "c1h", "50"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBCommentaire1.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - decalageHaut)
             Textc = TBComment1.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox6.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "c2g", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "c2h", "60"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBCommentaire2.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (X / 2.54 * 10) - marge_physique_gauche, (Y / 2.54 * 10) - marge_physique_haute - decalageHaut)
             Textc = TBComment2.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 / 2.54 * 10) - marge_physique_gauche, (Y2 / 2.54 * 10) - marge_physique_haute - decalageHaut)
         End If
 
         If CheckBox7.Checked AndAlso PictureBox4.Image IsNot Nothing Then
@@ -130,7 +120,7 @@ Partial Public Class Form1
             Dim scalecheck As Single
             Dim bmpLog As Bitmap
             Dim X As Single, Y As Single
-            Dim Largeur As Single, Hauteur As Single
+            Dim Hauteur As Single, Largeur As Single
             Dim RETOURrien As IntPtr
 
             X = Val(GetSetting("AppCan", "ReglDos", "sig", "136"))
@@ -141,16 +131,16 @@ Partial Public Class Form1
             ' The full bitmap is what gets printed.
             PictureBox2.Image = bmpLog.GetThumbnailImage(206, 135, Nothing, RETOURrien)
 
-            Largeur = 70
-            Hauteur = (Largeur) * (PictureBox4.Image.Width / PictureBox4.Image.Height)
+            Hauteur = 70
+            Largeur = (Hauteur) * (PictureBox4.Image.Width / PictureBox4.Image.Height)
             ' Unlike the positions, siech is read with CSng, which follows the current locale and
             ' throws on non-numeric text.
             scalecheck = CSng(GetSetting("AppCan", "gen", "siech", "1"))
-            Largeur = Largeur * scalecheck
             Hauteur = Hauteur * scalecheck
+            Largeur = Largeur * scalecheck
             X1 = (X / 2.54 * 10) - marge_physique_gauche
             Y1 = (Y / 2.54 * 10) - marge_physique_haute
-            e.Graphics.DrawImage(bmpLog, X1, Y1, Hauteur, Largeur)
+            e.Graphics.DrawImage(bmpLog, X1, Y1, Largeur, Hauteur)
         End If
 
         ' One page per job; extra copies come from PrinterSettings.Copies.
@@ -348,25 +338,23 @@ Partial Public Class Form1
 
 
 
-        Dim dpi As Single
+        Dim decalageHaut As Single
         Dim hdc As IntPtr = e.Graphics.GetHdc()
         dpiX = GetDeviceCaps(hdc, LOGPIXELSX)
         dpiY = GetDeviceCaps(hdc, LOGPIXELSY)
         marge_physique_gauche = CSng(GetDeviceCaps(hdc, PHYSICALOFFSETX) / dpiX * 100)
         marge_physique_haute = CSng(GetDeviceCaps(hdc, PHYSICALOFFSETY) / dpiY * 100)
         e.Graphics.ReleaseHdc(hdc)
-        dpi = 12.598425197
+        decalageHaut = 12.598425197
 
         If CheckBox2.Checked Then
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "ncg", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "nch", "20"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBNumCompte.Text
@@ -374,81 +362,73 @@ Partial Public Class Form1
             ' 2.54 * 10 converts them; 35 mm gives 137.8. DECX, DECY and DECX_Laser are added in
             ' mm before the conversion. The printer's hard margin is subtracted because the
             ' drawing origin starts at the printable area.
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
             Textc = CBNumCompte.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox3.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "tg", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "th", "30"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBNomTitulaire.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
             Textc = CBNomTitulaire.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox4.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "dag", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "dah", "40"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBDate.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
             Textc = TBDate.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
         End If
         If CheckBox5.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "c1g", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "c1h", "50"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBCommentaire1.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
             Textc = TBComment1.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 + DECX + DECX_Laser) / 2.54 * 10 - marge_physique_gauche, (Y2 + DECY) / 2.54 * 10 - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (X2 + DECX + DECX_Laser) / 2.54 * 10 - marge_physique_gauche, (Y2 + DECY) / 2.54 * 10 - marge_physique_haute - decalageHaut)
         End If
         If CheckBox6.Checked Then
 
             Dim X As Single, Y As Single
-            Dim X1 As Single
             Dim X2 As Single, Y2 As Single
             Dim Text As String
             Dim Textc As String
 
             X = Val(GetSetting("AppCan", "ReglDos", "c2g", "35"))
             Y = Val(GetSetting("AppCan", "ReglDos", "c2h", "60"))
-            X1 = 80
             X2 = X + 42
             Y2 = Y
             Text = LBCommentaire2.Text
-            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Text, FONTCHOISIE, Brushes.Black, (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
             Textc = TBComment2.Text
-            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - dpi)
+            e.Graphics.DrawString(Textc, FONTCHOISIE, Brushes.Black, (((X2 + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche, (((Y2 + DECY) / 2.54) * 10) - marge_physique_haute - decalageHaut)
         End If
 
         If CheckBox7.Checked AndAlso PictureBox4.Image IsNot Nothing Then
@@ -456,7 +436,7 @@ Partial Public Class Form1
             Dim scalecheck As Single
             Dim bmpLog As Bitmap
             Dim X As Single, Y As Single
-            Dim Largeur As Single, Hauteur As Single
+            Dim Hauteur As Single, Largeur As Single
             Dim RETOURrien As IntPtr
 
             X = Val(GetSetting("AppCan", "ReglDos", "sig", "136"))
@@ -465,17 +445,16 @@ Partial Public Class Form1
             bmpLog = CType(PictureBox4.Image, Bitmap)
             PictureBox4b.Image = bmpLog.GetThumbnailImage(206, 135, Nothing, RETOURrien)
 
-            Largeur = 70
-            Hauteur = (Largeur) * (PictureBox4.Image.Width / PictureBox4.Image.Height)
+            Hauteur = 70
+            Largeur = (Hauteur) * (PictureBox4.Image.Width / PictureBox4.Image.Height)
             scalecheck = CSng(GetSetting("AppCan", "gen", "siech", "1"))
-            Largeur = Largeur * scalecheck
             Hauteur = Hauteur * scalecheck
+            Largeur = Largeur * scalecheck
             X1 = (((X + DECX + DECX_Laser) / 2.54) * 10) - marge_physique_gauche
             Y1 = (((Y + DECY) / 2.54) * 10) - marge_physique_haute
-            ' Width is passed Hauteur and height Largeur, so the drawn height is fixed at 70
-            ' hundredths of an inch times siech and the width follows the image's aspect ratio. A
-            ' 400 x 200 image at siech 1 prints 140 x 70.
-            e.Graphics.DrawImage(bmpLog, X1, Y1, Hauteur, Largeur)
+            ' The drawn height is fixed at 70 hundredths of an inch times siech and the width
+            ' follows the image's aspect ratio. A 400 x 200 image at siech 1 prints 140 x 70.
+            e.Graphics.DrawImage(bmpLog, X1, Y1, Largeur, Hauteur)
         End If
 
         e.HasMorePages = False

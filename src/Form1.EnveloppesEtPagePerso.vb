@@ -35,10 +35,10 @@ Partial Public Class Form1
         e.Graphics.ReleaseHdc(hdc)
 
 
-        Dim Cdr As New System.Drawing.StringFormat()
+        Dim formatVertical As New System.Drawing.StringFormat()
         Dim px, py, esp, tx, ty, tt, tb, tl, ty1, tx1, larg_e As Single
 
-        Cdr.FormatFlags = StringFormatFlags.DirectionVertical
+        formatVertical.FormatFlags = StringFormatFlags.DirectionVertical
         larg_e = HAUTEUR_ENVELOPPE
 
         tx1 = Val(GetSetting("AppCan", "genenv", "eg1", "28")) + DECX
@@ -53,11 +53,10 @@ Partial Public Class Form1
 
 
         If CheckBox9.Checked = True Then
-            Dim Txt As String = ComboBox1.Text
             ' Settings hold millimetres, and mm / 2.54 * 10 gives hundredths of an inch: 28 mm
             ' gives 110.2. The physical margin is subtracted because the drawing origin sits at
             ' the printable corner, not at the paper edge.
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tb / 2.54) * 10) - marge_physique_gauche, ((tl / 2.54) * 10) - marge_physique_haute, Cdr)
+            e.Graphics.DrawString(ComboBox1.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tb / 2.54) * 10) - marge_physique_gauche, ((tl / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         ' Sender lines use fixed slots at ty1 + n * esp, so an unchecked sender line leaves a
@@ -67,8 +66,7 @@ Partial Public Class Form1
             tb = ty1 + esp
             tx = larg_e - tb
             ty = tt
-            Dim Txt As String = ComboBox2.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            e.Graphics.DrawString(ComboBox2.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         If CheckBox10a.Checked = True Then
@@ -76,8 +74,7 @@ Partial Public Class Form1
             tb = ty1 + 2 * esp
             tx = larg_e - tb
             ty = tt
-            Dim Txt As String = ComboBox2a.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            e.Graphics.DrawString(ComboBox2a.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         If CheckBox10b.Checked = True Then
@@ -85,8 +82,7 @@ Partial Public Class Form1
             tb = ty1 + 3 * esp
             tx = larg_e - tb
             ty = tt
-            Dim Txt As String = ComboBox2b.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            e.Graphics.DrawString(ComboBox2b.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
         '******
         px = Val(GetSetting("AppCan", "genenv", "dg1", "100")) + DECX
@@ -97,53 +93,48 @@ Partial Public Class Form1
         ' recipient line.
         tb = larg_e - py
         tl = px
-        ' var_ent counts only the recipient lines already drawn, so recipient lines close up when
+        ' nbLignesDest counts only the recipient lines already drawn, so recipient lines close up when
         ' some are unchecked. The first line always sits at py itself.
-        Dim var_ent As Integer = 0
+        Dim nbLignesDest As Integer = 0
 
         If CheckBox11.Checked = True Then
-            var_ent = var_ent + 1
-            Dim Txt As String = ComboDest1.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tb / 2.54) * 10) - marge_physique_gauche, ((tl / 2.54) * 10) - marge_physique_haute, Cdr)
+            nbLignesDest = nbLignesDest + 1
+            e.Graphics.DrawString(ComboDest1.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tb / 2.54) * 10) - marge_physique_gauche, ((tl / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         If CheckBox12.Checked = True Then
             tt = px
-            tb = py + var_ent * esp
+            tb = py + nbLignesDest * esp
             tx = larg_e - tb
             ty = tt
-            var_ent = var_ent + 1
-            Dim Txt As String = ComboDest2.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            nbLignesDest = nbLignesDest + 1
+            e.Graphics.DrawString(ComboDest2.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         If CheckBox13.Checked = True Then
             tt = px
-            tb = py + var_ent * esp
+            tb = py + nbLignesDest * esp
             tx = larg_e - tb
             ty = tt
-            var_ent = var_ent + 1
-            Dim Txt As String = ComboDest3.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            nbLignesDest = nbLignesDest + 1
+            e.Graphics.DrawString(ComboDest3.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         If CheckBox14.Checked = True Then
             tt = px
-            tb = py + var_ent * esp
+            tb = py + nbLignesDest * esp
             tx = larg_e - tb
             ty = tt
-            var_ent = var_ent + 1
-            Dim Txt As String = ComboDest4.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            nbLignesDest = nbLignesDest + 1
+            e.Graphics.DrawString(ComboDest4.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
 
         If CheckBox15.Checked = True Then
             tt = px
-            tb = py + var_ent * esp
+            tb = py + nbLignesDest * esp
             tx = larg_e - tb
             ty = tt
-            Dim Txt As String = ComboDest5.Text
-            e.Graphics.DrawString(Txt, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, Cdr)
+            e.Graphics.DrawString(ComboDest5.Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((tx / 2.54) * 10) - marge_physique_gauche, ((ty / 2.54) * 10) - marge_physique_haute, formatVertical)
         End If
         '*******
         ' The logo box starts checked (cblog "1") with no logo loaded, so an empty box is skipped.
@@ -170,7 +161,6 @@ Partial Public Class Form1
             taille_logo_l = taille_logo_l * ech
 
             bmp = PictureBox5.Image
-            PictureBox5b.Image = bmp.GetThumbnailImage(PictureBox5.Image.Width, PictureBox5.Image.Height, Nothing, New IntPtr)
             PictureBox5b.Image = bmp.GetThumbnailImage(PictureBox5.Image.Width, PictureBox5.Image.Height, Nothing, New IntPtr)
             Dim pts() As Point
 
@@ -213,7 +203,7 @@ Partial Public Class Form1
         e.Graphics.ReleaseHdc(hdc)
 
         Dim px, py, esp As Single
-        Dim i, var_ent As Integer
+        Dim i, nbLignesDest As Integer
         ' Sender lines keep fixed slots at eh1 + n * eesp.
         px = Val(GetSetting("AppCan", "genenv", "eg1", "28")) + DECX + DECX_Laser
         py = Val(GetSetting("AppCan", "genenv", "eh1", "10")) + DECY
@@ -231,8 +221,8 @@ Partial Public Class Form1
         Dim destt() As ComboBox = {ComboDest1, ComboDest2, ComboDest3, ComboDest4, ComboDest5}
         For i = 0 To 4
             If dest(i).Checked Then
-                e.Graphics.DrawString(destt(i).Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((px / 2.54) * 10) - marge_physique_gauche, (((py + var_ent * esp) / 2.54) * 10) - marge_physique_haute)
-                var_ent = var_ent + 1
+                e.Graphics.DrawString(destt(i).Text, FONTCHOISIE, System.Drawing.Brushes.Black, ((px / 2.54) * 10) - marge_physique_gauche, (((py + nbLignesDest * esp) / 2.54) * 10) - marge_physique_haute)
+                nbLignesDest = nbLignesDest + 1
             End If
         Next
         If CheckBox8.Checked AndAlso PictureBox5.Image IsNot Nothing Then
@@ -636,7 +626,7 @@ Partial Public Class Form1
                 X = ((Val(GetSetting("AppCan", "RegPers", "log" & (i + 1), "125")) + DECX + DECX_Laser) / 2.54) * 10 - marge_physique_gauche
                 Y = ((Val(GetSetting("AppCan", "RegPers", "loh" & (i + 1), defh(i))) + DECY) / 2.54) * 10 - marge_physique_haute
                 h = 60 * CSng(GetSetting("AppCan", "RegPers", "loech" & (i + 1), "1"))
-                e.Graphics.DrawImage(logos(i).Image, X, Y, CSng(h * logos(i).Image.Width / logos(i).Image.Height), h)
+                e.Graphics.DrawImage(logos(i).Image, X, Y, h * logos(i).Image.Width / logos(i).Image.Height, h)
             End If
         Next
         e.HasMorePages = False

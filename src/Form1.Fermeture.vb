@@ -58,7 +58,6 @@ Partial Public Class Form1
         ' Starts from the incoming Cancel value, so a cancel set earlier in the close chain is
         ' kept; answering Yes never clears it.
         Dim Cancel As Boolean = eventArgs.Cancel
-        Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         Dim Msg As String
 
         Msg = "Voulez-vous vraiment quitter ?"

@@ -102,8 +102,6 @@ Partial Public Class Form1
 
     Private Sub ComboBanque_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBanque.SelectedIndexChanged
 
-        Dim i As Integer
-
         PictureBox8.Visible = False
         PictureBox9.Visible = False
         PictureBox10.Visible = False
@@ -332,15 +330,15 @@ Partial Public Class Form1
         lpOper = "open"
         lpParams = 0
         lpdirectory = 0
-        ShellExecute(0, lpOper, strTemplate, lpParams, lpdirectory, 1)
+        ShellExecute(0, lpOper, strTemplate, lpParams, lpdirectory, SW_SHOWNORMAL)
 
     End Sub
 
     Private Sub RadioButtonVert_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonVert.CheckedChanged
         If RadioButtonVert.Checked = True Then
             Dim message As String
-            If CStr(GetSetting("AppCan", "gen", "LetCheq", "0")) = "1" Then
-                message = String.Format("L'impression verticale ne peut pas s'appliquer pour les lettres-chèques. Voulez-vous annuler l'option lettre-chèque ?", "")
+            If GetSetting("AppCan", "gen", "LetCheq", "0") = "1" Then
+                message = "L'impression verticale ne peut pas s'appliquer pour les lettres-chèques. Voulez-vous annuler l'option lettre-chèque ?"
 
                 ' If the user keeps the cheque-letter option, the choice goes back to horizontal
                 ' and the Sub exits before impv is saved.
@@ -367,7 +365,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Apercu_Cheque()
-        Dim height, largeur As Single, numbanque As Short
+        Dim hauteur, largeur As Single, numbanque As Short
 
         ' With licence status 2, the ordering dialog is shown instead of any preview.
         If STATUTLICENCE = 2 Then
@@ -380,7 +378,7 @@ Partial Public Class Form1
         End If
 
         numbanque = ComboBanque.SelectedIndex
-        height = reglages.LireReglageBanque(numbanque, "HCH")
+        hauteur = reglages.LireReglageBanque(numbanque, "HCH")
         largeur = reglages.LireReglageBanque(numbanque, "LCH")
 
         If RadioButtonHoriz.Checked = True Then
@@ -394,7 +392,7 @@ Partial Public Class Form1
             ' PaperSize is in hundredths of an inch, and the Single result is rounded to an
             ' integer. Example: a value of 85 gives 85 × 3.98 = 338.3, stored as 338. Only the
             ' height includes DECY_Laser.
-            PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = max(height, height + (DECY + DECY_Laser + DECY_LETTRE_CHEQUE)) * 3.98
+            PrintDocumentPaysage.DefaultPageSettings.PaperSize.Height = max(hauteur, hauteur + (DECY + DECY_Laser + DECY_LETTRE_CHEQUE)) * 3.98
             PrintDocumentPaysage.DefaultPageSettings.PaperSize.Width = max(largeur, largeur + (DECX + DECX_LETTRE_CHEQUE)) * 3.98
             PrintPreviewDialog1.PrintPreviewControl.Zoom = 1
 
