@@ -51,7 +51,7 @@ Partial Public Class Form1
 
     Private Sub PrintDocumentPaysage_PrintPage(sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentPaysage.PrintPage
         Dim sommechere, nbre, mynum As String
-        Dim lg, hsstb As Single
+        Dim lg, decalageHaut As Single
         Dim x1, y1, x2, y2, x3, y3, x4, y4, x5, y5 As Single
 
         Dim Banqueencours As Short = ComboBanque.SelectedIndex
@@ -90,7 +90,7 @@ Partial Public Class Form1
 
         e.Graphics.ReleaseHdc(hdcST)
 
-        hsstb = 12.598425
+        decalageHaut = 12.598425
         ' formatte may swap the amount in words for the unregistered-version text and open a
         ' dialog while the page is printing.
         mynum = formatte(TextBoxSommeChiffre.Text, TextChiffre.Text)
@@ -103,22 +103,22 @@ Partial Public Class Form1
         ' Bank settings are in millimetres, and x / 2.54 * 10 turns them into hundredths of an
         ' inch. For example, 50 mm gives 196.85, less the physical margin so the position is
         ' measured from the paper edge.
-        e.Graphics.DrawString(sommeenlettres, Me.FONTCHOISIE, Brushes.Black, CSng(x1 / 2.54 * 10 - marge_physique_gauche), CSng(y1 / 2.54 * 10 - marge_physique_haute - hsstb))
+        e.Graphics.DrawString(sommeenlettres, Me.FONTCHOISIE, Brushes.Black, CSng(x1 / 2.54 * 10 - marge_physique_gauche), CSng(y1 / 2.54 * 10 - marge_physique_haute - decalageHaut))
 
         'ecriture de l'ordre
         x2 = reglages.LireReglageBanque(Banqueencours, "DG") + DECX + DECX_Laser + xdecallagepourcentrelalettredecheque
         y2 = reglages.LireReglageBanque(Banqueencours, "DH") + DECY + DECY_LETTRE_CHEQUE
-        e.Graphics.DrawString((ComboOrdre.Text), Me.FONTCHOISIE, Brushes.Black, CSng(x2 / 2.54 * 10 - marge_physique_gauche), CSng(y2 / 2.54 * 10 - marge_physique_haute - hsstb))
+        e.Graphics.DrawString((ComboOrdre.Text), Me.FONTCHOISIE, Brushes.Black, CSng(x2 / 2.54 * 10 - marge_physique_gauche), CSng(y2 / 2.54 * 10 - marge_physique_haute - decalageHaut))
 
         'ecriture de la date
         x3 = reglages.LireReglageBanque(Banqueencours, "DAG") + DECX + DECX_Laser + xdecallagepourcentrelalettredecheque
         y3 = reglages.LireReglageBanque(Banqueencours, "DAH") + DECY + DECY_LETTRE_CHEQUE
-        e.Graphics.DrawString((TextDate.Text), Me.FONTCHOISIE, Brushes.Black, CSng(x3 / 2.54 * 10 - marge_physique_gauche), CSng(y3 / 2.54 * 10 - marge_physique_haute - hsstb))
+        e.Graphics.DrawString((TextDate.Text), Me.FONTCHOISIE, Brushes.Black, CSng(x3 / 2.54 * 10 - marge_physique_gauche), CSng(y3 / 2.54 * 10 - marge_physique_haute - decalageHaut))
 
         'ecriture du motif
         x4 = reglages.LireReglageBanque(Banqueencours, "LG") + DECX + DECX_Laser + xdecallagepourcentrelalettredecheque
         y4 = reglages.LireReglageBanque(Banqueencours, "LH") + DECY + DECY_LETTRE_CHEQUE
-        e.Graphics.DrawString((ComboMemo.Text), Me.FONTCHOISIE, Brushes.Black, CSng(x4 / 2.54 * 10 - marge_physique_gauche), CSng(y4 / 2.54 * 10 - marge_physique_haute - hsstb))
+        e.Graphics.DrawString((ComboMemo.Text), Me.FONTCHOISIE, Brushes.Black, CSng(x4 / 2.54 * 10 - marge_physique_gauche), CSng(y4 / 2.54 * 10 - marge_physique_haute - decalageHaut))
 
         'ecriture de la somme en chiffres et montant maximum
         x5 = reglages.LireReglageBanque(Banqueencours, "SCG") + DECX + DECX_Laser + xdecallagepourcentrelalettredecheque
@@ -130,7 +130,7 @@ Partial Public Class Form1
         ' without cents.
         nbre = TextChiffre.Text.Replace(Chr(160), "").Replace(sommechere, "") + StrDup(3, CARLIMITATION)
         nbre = nbre.Replace(",00", "").Replace(".00", "")
-        e.Graphics.DrawString(nbre, Me.FONTCHOISIE, Brushes.Black, CSng(x5 / 2.54 * 10 - marge_physique_gauche), CSng(y5 / 2.54 * 10 - marge_physique_haute - hsstb))
+        e.Graphics.DrawString(nbre, Me.FONTCHOISIE, Brushes.Black, CSng(x5 / 2.54 * 10 - marge_physique_gauche), CSng(y5 / 2.54 * 10 - marge_physique_haute - decalageHaut))
 
         If Me.CheckBox1.Checked = True AndAlso Me.PictureBox1.Image IsNot Nothing Then
             'Insertion du logo
@@ -159,7 +159,7 @@ Partial Public Class Form1
             Dim sortielogoY As Single
 
             sortielogoX = CSng(xsortielogo / 2.54 * 10 - marge_physique_gauche)
-            ' Unlike the text fields, hsstb is not subtracted from the logo's position.
+            ' Unlike the text fields, decalageHaut is not subtracted from the logo's position.
             sortielogoY = CSng(ysortielogo / 2.54 * 10 - marge_physique_haute)
             e.Graphics.DrawImage(img, sortielogoX, sortielogoY, largeurlogo, hauteurlogo)
 

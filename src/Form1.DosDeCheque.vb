@@ -317,10 +317,10 @@ Partial Public Class Form1
     ''' and the laser centring offset.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentDosDeChequePaysage.PrintPage
-        Dim Ifb As Short
+        Dim numBanque As Short
         Dim LargeurCHQ As Single
-        Ifb = ComboBanque.SelectedIndex
-        LargeurCHQ = reglages.LireReglageBanque(Ifb, "LCH")
+        numBanque = ComboBanque.SelectedIndex
+        LargeurCHQ = reglages.LireReglageBanque(numBanque, "LCH")
 
         ' The laser shift only moves X. DECY_Laser stays 0 in both branches and is never added to
         ' Y.

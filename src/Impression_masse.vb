@@ -270,7 +270,7 @@ Public Class Impression_masse
         Dim DG, DH, DAG, DAH, LG, LH, SL1G, SL1H, SL1L, SCG, SCH, SG, SH As Single
         Dim decalage_rafale As Short
         Dim LCH As Single
-        Dim hWndDc As IntPtr
+        Dim hdc As IntPtr
         Dim index_banque As Short
         Dim mCurrentFont As Font
         Dim SOMMETEXTE As String
@@ -300,48 +300,48 @@ Public Class Impression_masse
         End If
 
         'Obtention du poid physique des lettres
-        hWndDc = e.Graphics.GetHdc()
+        hdc = e.Graphics.GetHdc()
         ' LOGPIXELSX donne le nombre de pixels par pouce suivant X. 
-        dpiX = GetDeviceCaps(hWndDc, LOGPIXELSX)
+        dpiX = GetDeviceCaps(hdc, LOGPIXELSX)
         ' Même manip suivant Y.
-        dpiY = GetDeviceCaps(hWndDc, LOGPIXELSY)
+        dpiY = GetDeviceCaps(hdc, LOGPIXELSY)
         ' PHYSICALOFFSETX donne la marge non imprimable di à la taille physique de papier de l'imprimante (en pixels par pouces).
         'On change l'unité en cm et on affecte tout ça dans la variable marge_physique_gauche.
-        Me.marge_physique_gauche = (GetDeviceCaps(hWndDc, PHYSICALOFFSETX) / dpiX) * 100
-        Me.marge_physique_haute = (GetDeviceCaps(hWndDc, PHYSICALOFFSETY) / dpiY) * 100
-        e.Graphics.ReleaseHdc(hWndDc)
+        Me.marge_physique_gauche = (GetDeviceCaps(hdc, PHYSICALOFFSETX) / dpiX) * 100
+        Me.marge_physique_haute = (GetDeviceCaps(hdc, PHYSICALOFFSETY) / dpiY) * 100
+        e.Graphics.ReleaseHdc(hdc)
 
         'taille des polices et police utilisé pour l'écriture manuscrite sur les cheques
         mCurrentFont = Form1.FONTCHOISIE
         ' 12.598425 hundredths of an inch is 3.2 mm. Every text is raised by it; the signature is
         ' not.
-        Dim EspaceEntreLigne As Single
-        EspaceEntreLigne = 12.598425
+        Dim decalageHaut As Single
+        decalageHaut = 12.598425
 
         SL1G = reglages.LireReglageBanque(index_banque, "SL1G")
         SL1H = reglages.LireReglageBanque(index_banque, "SL1H")
         SL1L = reglages.LireReglageBanque(index_banque, "SL1L")
         SOMMETEXTE = SOMMELETTRE
-        e.Graphics.DrawString(SOMMETEXTE, mCurrentFont, System.Drawing.Brushes.Black, ((SL1G + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((SL1H + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(SOMMETEXTE, mCurrentFont, System.Drawing.Brushes.Black, ((SL1G + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((SL1H + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - decalageHaut)
 
 
         DG = reglages.LireReglageBanque(index_banque, "DG")
         DH = reglages.LireReglageBanque(index_banque, "DH")
 
-        e.Graphics.DrawString(ORDRE, mCurrentFont, System.Drawing.Brushes.Black, ((DG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((DH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(ORDRE, mCurrentFont, System.Drawing.Brushes.Black, ((DG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((DH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - decalageHaut)
         '   DATE
 
         DAG = reglages.LireReglageBanque(index_banque, "DAG")
         DAH = reglages.LireReglageBanque(index_banque, "DAH")
 
 
-        e.Graphics.DrawString(DATECHEQUE, mCurrentFont, System.Drawing.Brushes.Black, ((DAG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((DAH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(DATECHEQUE, mCurrentFont, System.Drawing.Brushes.Black, ((DAG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((DAH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - decalageHaut)
 
         'LIEU
         LG = reglages.LireReglageBanque(index_banque, "LG")
         LH = reglages.LireReglageBanque(index_banque, "LH")
 
-        e.Graphics.DrawString(MEMO, mCurrentFont, System.Drawing.Brushes.Black, ((LG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((LH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(MEMO, mCurrentFont, System.Drawing.Brushes.Black, ((LG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((LH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - decalageHaut)
 
 
         'SOMME
@@ -357,7 +357,7 @@ Public Class Impression_masse
         SOMMETEXTE = SOMMETEXTE.Replace(",00", "").Replace(".00", "")
         'Ajoute un espace entre le signe monétaire et le nombre
         SOMMETEXTE = SOMMETEXTE.Replace(Form1.SYMBOLEMONNAIE, " " & Form1.SYMBOLEMONNAIE)
-        e.Graphics.DrawString(SOMMETEXTE, mCurrentFont, System.Drawing.Brushes.Black, ((SCG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((SCH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - EspaceEntreLigne)
+        e.Graphics.DrawString(SOMMETEXTE, mCurrentFont, System.Drawing.Brushes.Black, ((SCG + Form1.DECX + Form1.DECX_Laser + decalage_rafale) / 2.54) * 10 - Me.marge_physique_gauche, ((SCH + Form1.DECY + Form1.DECY_LETTRE_CHEQUE) / 2.54) * 10 - Me.marge_physique_haute - decalageHaut)
 
         'signature
         If CheckBox1.Checked = True AndAlso Form1.PictureBox1.Image IsNot Nothing Then
@@ -562,8 +562,8 @@ Public Class Impression_masse
         Dim index_banque As Short
         Dim HCH As Single
         Dim DG, DH, DAG, DAH, LG, LH, SL1G, SL1H, SCG, SCH, SG, SH, SL1L As Single
-        Dim hWndDc As IntPtr
-        Dim sformmat As StringFormat
+        Dim hdc As IntPtr
+        Dim formatVertical As StringFormat
         Dim NewHeight, NewWidth, EchelleSignature As Single
         Dim SOMMETEXTE As String
         Dim SEPARATEUR As String
@@ -586,30 +586,30 @@ Public Class Impression_masse
         End If
 
         'Obtention du poid physique des lettres
-        hWndDc = e.Graphics.GetHdc()
+        hdc = e.Graphics.GetHdc()
         ' LOGPIXELSX donne le nombre de pixels par pouce suivant X. 
-        dpiX = GetDeviceCaps(hWndDc, LOGPIXELSX)
+        dpiX = GetDeviceCaps(hdc, LOGPIXELSX)
         ' Même manip suivant Y.
-        dpiY = GetDeviceCaps(hWndDc, LOGPIXELSY)
+        dpiY = GetDeviceCaps(hdc, LOGPIXELSY)
         ' PHYSICALOFFSETX donne la marge non imprimable di à la taille physique de papier de l'imprimante (en pixels par pouces).
         'On change l'unité en cm et on affecte tout ça dans la variable marge_physique_gauche.
-        Me.marge_physique_gauche = (GetDeviceCaps(hWndDc, PHYSICALOFFSETX) / dpiX) * 100
-        Me.marge_physique_haute = (GetDeviceCaps(hWndDc, PHYSICALOFFSETY) / dpiY) * 100
-        e.Graphics.ReleaseHdc(hWndDc)
+        Me.marge_physique_gauche = (GetDeviceCaps(hdc, PHYSICALOFFSETX) / dpiX) * 100
+        Me.marge_physique_haute = (GetDeviceCaps(hdc, PHYSICALOFFSETY) / dpiY) * 100
+        e.Graphics.ReleaseHdc(hdc)
 
         'Texte écrit verticalement
-        sformmat = New StringFormat
-        sformmat.FormatFlags = StringFormatFlags.DirectionVertical
+        formatVertical = New StringFormat
+        formatVertical.FormatFlags = StringFormatFlags.DirectionVertical
 
         SL1G = reglages.LireReglageBanque(index_banque, "SL1G") + Form1.DECX
         SL1H = reglages.LireReglageBanque(index_banque, "SL1H") + Form1.DECY + Form1.DECY_Laser
         SL1L = reglages.LireReglageBanque(index_banque, "SL1L")
         SOMMETEXTE = SOMMELETTRE
-        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - SL1H) / 2.54 * 10 - Me.marge_physique_gauche, SL1G / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - SL1H) / 2.54 * 10 - Me.marge_physique_gauche, SL1G / 2.54 * 10 - Me.marge_physique_haute, formatVertical)
 
         DG = reglages.LireReglageBanque(index_banque, "DG") + Form1.DECX
         DH = reglages.LireReglageBanque(index_banque, "DH") + Form1.DECY + Form1.DECY_Laser
-        e.Graphics.DrawString(ORDRE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - DH) / 2.54 * 10 - Me.marge_physique_gauche, DG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(ORDRE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - DH) / 2.54 * 10 - Me.marge_physique_gauche, DG / 2.54 * 10 - Me.marge_physique_haute, formatVertical)
 
         'Endroit ou l'on devrez changer vos coordonées.
 
@@ -619,13 +619,13 @@ Public Class Impression_masse
         DAG = reglages.LireReglageBanque(index_banque, "DAG") + Form1.DECX
         DAH = reglages.LireReglageBanque(index_banque, "DAH") + Form1.DECY + Form1.DECY_Laser
 
-        e.Graphics.DrawString(DATECHEQUE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - DAH) / 2.54 * 10 - Me.marge_physique_gauche, DAG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(DATECHEQUE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - DAH) / 2.54 * 10 - Me.marge_physique_gauche, DAG / 2.54 * 10 - Me.marge_physique_haute, formatVertical)
 
         'LIEU
         LG = reglages.LireReglageBanque(index_banque, "LG") + Form1.DECX
         LH = reglages.LireReglageBanque(index_banque, "LH") + Form1.DECY + Form1.DECY_Laser
 
-        e.Graphics.DrawString(MEMO, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - LH) / 2.54 * 10 - Me.marge_physique_gauche, LG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(MEMO, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - LH) / 2.54 * 10 - Me.marge_physique_gauche, LG / 2.54 * 10 - Me.marge_physique_haute, formatVertical)
 
         'SOMME
         SCG = reglages.LireReglageBanque(index_banque, "SCG") + Form1.DECX
@@ -636,7 +636,7 @@ Public Class Impression_masse
         SOMMETEXTE = SOMMETEXTE.Replace(",00", "").Replace(".00", "")
         'Ajoute un espace entre le signe monétaire et le nombre
         SOMMETEXTE = SOMMETEXTE.Replace(Form1.SYMBOLEMONNAIE, " " & Form1.SYMBOLEMONNAIE)
-        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - SCH) / 2.54 * 10 - Me.marge_physique_gauche, SCG / 2.54 * 10 - Me.marge_physique_haute, sformmat)
+        e.Graphics.DrawString(SOMMETEXTE, Form1.FONTCHOISIE, System.Drawing.Brushes.Black, (HCH - SCH) / 2.54 * 10 - Me.marge_physique_gauche, SCG / 2.54 * 10 - Me.marge_physique_haute, formatVertical)
         'signature
         If CheckBox1.Checked = True AndAlso Form1.PictureBox1.Image IsNot Nothing Then
             'Example pour placer votre signature en orientation logiquement verticale.
