@@ -490,8 +490,8 @@ Partial Public Class Form1
             DECY_Laser = 0
         Else
             DECX_Laser = 0
-            ' This centres the cheque height within 210. For example, hauteurCheque = 80 gives DECY_Laser
-            ' = -65.
+            ' This centres the cheque height within 210. For example, hauteurCheque = 80 gives
+            ' DECY_Laser = -65.
             DECY_Laser = -(210 - hauteurCheque) / 2
         End If
         Dim hDC As IntPtr = e.Graphics.GetHdc()
@@ -522,8 +522,8 @@ Partial Public Class Form1
         Dim x1 As Single
         Dim y1 As Single
         ' Portrait prints the landscape layout turned a quarter turn: the bank's distance from the
-        ' top, taken from the cheque height hauteurCheque, becomes the page x, and the distance from the
-        ' left becomes the page y. The text is then drawn with DirectionVertical to match.
+        ' top, taken from hauteurCheque, becomes the page x, and the distance from the left becomes
+        ' the page y. The text is then drawn with DirectionVertical to match.
         x1 = hauteurCheque - yh
         y1 = xg
 

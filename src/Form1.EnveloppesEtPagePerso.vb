@@ -93,8 +93,8 @@ Partial Public Class Form1
         ' recipient line.
         tb = larg_e - py
         tl = px
-        ' nbLignesDest counts only the recipient lines already drawn, so recipient lines close up when
-        ' some are unchecked. The first line always sits at py itself.
+        ' nbLignesDest counts only the recipient lines already drawn, so recipient lines close up
+        ' when some are unchecked. The first line always sits at py itself.
         Dim nbLignesDest As Integer = 0
 
         If CheckBox11.Checked = True Then

@@ -575,8 +575,7 @@ Public Class Impression_masse
         HCH = reglages.LireReglageBanque(index_banque, "HCH")  ' Hauteur du chèque
 
 
-        ' The central laser offset is negative: a 170 mm height
-        ' gives -20 mm in Y.
+        ' The central laser offset is negative: a 170 mm height gives -20 mm in Y.
         If Form1.LASERCENTRAL = False Then
             Form1.DECX_Laser = 0
             Form1.DECY_Laser = 0
